@@ -1,0 +1,4 @@
+Partial Class Yatky_10DiceForm
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,114 @@
+Imports System.Media.SoundPlayer
+
+Partial Public Class Yatky_10DiceForm
+  Inherits System.Windows.Forms.Form
+
+  Public Sub Go()
+
+    ClearPlayerCheckmarks()
+    ' Only PlayerNumber values 1 to 6 are handled. Any other value skips SetPlayerNumber and
+    ' checks no player-count menu item here.
+    If PlayerNumber = 1 Then
+      SetPlayerNumber(1)
+      OneMenu.Checked = True
+
+
+    End If
+    If PlayerNumber = 2 Then
+      SetPlayerNumber(2)
+      TwoMenu.Checked = True
+    End If
+    If PlayerNumber = 3 Then
+      SetPlayerNumber(3)
+      ThreeMenu.Checked = True
+    End If
+    If PlayerNumber = 4 Then
+      SetPlayerNumber(4)
+      FourMenu.Checked = True
+
+    End If
+    If PlayerNumber = 5 Then
+      SetPlayerNumber(5)
+      FiveMenu.Checked = True
+    End If
+    If PlayerNumber = 6 Then
+      SetPlayerNumber(6)
+      SixMenu.Checked = True
+    End If
+
+    ' Only stakes of 100 and 1000 are shown. Any other C leaves both stake menu items as they
+    ' were.
+    If C = 1000 Then
+      ThousandMenu.Checked = True
+      HundredMenu.Checked = False
+
+    End If
+    If C = 100 Then
+      ThousandMenu.Checked = False
+      HundredMenu.Checked = True
+    End If
+
+
+    ' The cash labels are filled from the saved Y10Cash1 to Y10Cash6 settings, so they show the
+    ' amounts from the last save.
+    lblCash1.Text = My.Settings.Y10Cash1
+    lblCash2.Text = My.Settings.Y10Cash2
+    lblCash3.Text = My.Settings.Y10Cash3
+    lblCash4.Text = My.Settings.Y10Cash4
+    lblCash5.Text = My.Settings.Y10Cash5
+    lblCash6.Text = My.Settings.Y10Cash6
+
+
+    ' When the first name box is empty it gets focus, so typing starts there.
+    If txtName1.Text = "" Then
+      txtName1.Focus()
+    End If
+
+    EnterHiScore()
+
+  End Sub
+
+
+  Private Sub NewGameMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NewGameMenu.Click
+    NewGame()
+  End Sub
+
+  Private Sub ResetMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ResetMenu.Click
+
+    ' Dialog1 is one shared dialog, so its title and message are set on every use.
+    Dialog1.Text = "Reset game?"
+    Dialog1.Label1.Text = ("Are you sure you want to reset the game?")
+
+
+    ' ShowDialog blocks until Dialog1 closes, so its DialogResult is read only after the player
+    ' answers.
+    Dialog1.ShowDialog()
+
+
+    ' Only OK resets. Cancel or closing the dialog leaves the game unchanged.
+    If Dialog1.DialogResult = Windows.Forms.DialogResult.OK Then
+
+      Store = 0
+      ResetGame()
+      ' My.Settings.Save writes the user settings to disk. Without it, settings changes last only
+      ' until the program exits.
+      My.Settings.Save()
+
+      ResetGame()
+
+
+    End If
+
+  End Sub
+
+  Private Sub SaveMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveMenu.Click
+    Store = 1
+    SaveGame()
+    ' Without this save, settings changes last only until the program exits.
+    My.Settings.Save()
+
+
+
+  End Sub
+
+End Class

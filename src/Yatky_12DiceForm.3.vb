@@ -1,0 +1,941 @@
+Partial Public Class Yatky_12DiceForm
+    Inherits System.Windows.Forms.Form
+
+#Region " Playing yatky                     "
+
+    ''' <summary>
+    ''' Brings the menus and cash labels into line with the stored game state.
+    ''' </summary>
+    Sub Go()
+
+        ' Checkmarks are cleared before one is set, so only one player-count item is ever
+        ' checked. A PlayerNumber outside 1 to 6 leaves none checked and SetPlayerNumber is
+        ' not called.
+        ClearPlayerCheckmarks()
+        If PlayerNumber = 1 Then
+            SetPlayerNumber(1)
+            OneMenu.Checked = True
+        End If
+        If PlayerNumber = 2 Then
+            SetPlayerNumber(2)
+            TwoMenu.Checked = True
+        End If
+        If PlayerNumber = 3 Then
+            SetPlayerNumber(3)
+            ThreeMenu.Checked = True
+        End If
+        If PlayerNumber = 4 Then
+            SetPlayerNumber(4)
+            FourMenu.Checked = True
+        End If
+        If PlayerNumber = 5 Then
+            SetPlayerNumber(5)
+            FiveMenu.Checked = True
+        End If
+        If PlayerNumber = 6 Then
+            SetPlayerNumber(6)
+            SixMenu.Checked = True
+        End If
+
+
+        ' A C other than 1000 or 100 leaves both stake menu items as they were.
+        If C = 1000 Then
+            ThousandMenu.Checked = True
+            HundredMenu.Checked = False
+        End If
+        If C = 100 Then
+            ThousandMenu.Checked = False
+            HundredMenu.Checked = True
+        End If
+
+        ' The cash labels are filled from the saved settings, not from C1 to C6.
+        lblCash1.Text = My.Settings.Y12Cash1
+        lblCash2.Text = My.Settings.Y12Cash2
+        lblCash3.Text = My.Settings.Y12Cash3
+        lblCash4.Text = My.Settings.Y12Cash4
+        lblCash5.Text = My.Settings.Y12Cash5
+        lblCash6.Text = My.Settings.Y12Cash6
+
+        ' Focus goes to the first name box only while it is empty, so a returning game keeps
+        ' its names.
+        If txtName1.Text = "" Then
+            txtName1.Focus()
+        End If
+        EnterHiScore()
+
+    End Sub
+
+    Private Sub NewGameMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewGameMenu.Click     'new game menu item
+        NewGame()
+    End Sub
+
+    Private Sub ResetMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetMenu.Click     'reset game
+        With Dialog1
+            .Text = "Reset game?"                                           'message box is called
+            .Label1.Text = "Are you sure you want to reset the game?"
+            .ShowDialog()
+            If .DialogResult = Windows.Forms.DialogResult.OK Then
+                ' Store = 0 makes the exit handler ask again before saving.
+                Store = 0
+                ' The game is reset before the settings are saved, so the reset state is what
+                ' gets stored.
+                ResetGame()
+                My.Settings.Save()
+                ResetGame()
+            End If
+        End With
+    End Sub
+
+    Private Sub SaveMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveMenu.Click        'save game menu item
+        ' Store = 1 makes exit save silently without showing the prompt.
+        Store = 1
+        SaveGame()
+        My.Settings.Save()
+    End Sub
+
+    Private Sub ExitMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenu.Click        'exit game and save if not
+        ' Any Store value other than 0 or 1 exits with neither a save nor a prompt.
+        If Store = 1 Then
+            SaveGame()
+            My.Settings.Save()
+        End If
+
+        If Store = 0 Then
+
+            With Dialog1
+                .Text = "Save game?"                                                                    'message box called
+                .Label1.Text = "Would you like to save the game before closing?"
+                .ShowDialog()
+
+                ' Cancel means "don't save": the game is reset and the settings go back to
+                ' their defaults, discarding saved progress. Any result other than OK or
+                ' Cancel neither saves nor resets.
+                If .DialogResult = Windows.Forms.DialogResult.Cancel Then
+                    ResetGame()
+                    My.Settings.Reset()
+                ElseIf .DialogResult = Windows.Forms.DialogResult.OK Then
+                    SaveGame()
+                    My.Settings.Save()
+                End If
+            End With
+        End If
+
+        If Sound = 1 Then
+            ' Background play returns at once, so Close is not held up by the sound.
+            My.Computer.Audio.Play(My.Resources.goodbye, AudioPlayMode.Background)
+        End If
+
+        ' Close runs after saving or resetting has finished, so the form closes with the
+        ' settings already settled.
+        Close()
+
+    End Sub
+
+
+    Private Sub OneMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OneMenu.Click     'number of player change
+        ' The old checkmark is cleared first so only the chosen count stays checked.
+        ClearPlayerCheckmarks()
+        SetPlayerNumber(1)
+        OneMenu.Checked = True
+
+    End Sub
+
+    Private Sub TwoMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwoMenu.Click        'change number of players
+        ClearPlayerCheckmarks()
+        SetPlayerNumber(2)
+        TwoMenu.Checked = True
+    End Sub
+    Private Sub ThreeMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThreeMenu.Click        'change number of players
+        ClearPlayerCheckmarks()
+        SetPlayerNumber(3)
+        ThreeMenu.Checked = True
+    End Sub
+
+    Private Sub FourMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourMenu.Click        'change number of players
+        ClearPlayerCheckmarks()
+        SetPlayerNumber(4)
+        FourMenu.Checked = True
+    End Sub
+    Private Sub FiveMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiveMenu.Click       'change number of players
+        ClearPlayerCheckmarks()
+        SetPlayerNumber(5)
+        FiveMenu.Checked = True
+    End Sub
+    Private Sub SixMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixMenu.Click     'change number of players
+        ClearPlayerCheckmarks()
+        SetPlayerNumber(6)
+        SixMenu.Checked = True
+    End Sub
+
+
+    Private Sub OnMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnMenu.Click     'turn sound on
+        OnMenu.Checked = True
+        OffMenu.Checked = False
+        ' The exit sound is played only while Sound is 1.
+        Sound = 1
+    End Sub
+
+    Private Sub OffMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OffMenu.Click
+        OnMenu.Checked = False
+        OffMenu.Checked = True
+        Sound = 0
+    End Sub
+
+    Private Sub ThousandMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThousandMenu.Click
+        ThousandMenu.Checked = True
+        HundredMenu.Checked = False
+        ' Overwrites the balance of all six players, including seats not in play, with 1000. C
+        ' itself is not changed here.
+        C1 = 1000
+        lblCash1.Text = C1
+        C2 = 1000
+        lblCash2.Text = C2
+        C3 = 1000
+        lblCash3.Text = C3
+        C4 = 1000
+        lblCash4.Text = C4
+        C5 = 1000
+        lblCash5.Text = C5
+        C6 = 1000
+        lblCash6.Text = C6
+    End Sub
+
+    Private Sub HundredMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HundredMenu.Click
+        ThousandMenu.Checked = False
+        HundredMenu.Checked = True
+        ' Overwrites the balance of all six players with 100, discarding current balances. C
+        ' itself is not changed here.
+        C1 = 100
+        lblCash1.Text = C1
+        C2 = 100
+        lblCash2.Text = C2
+        C3 = 100
+        lblCash3.Text = C3
+        C4 = 100
+        lblCash4.Text = C4
+        C5 = 100
+        lblCash5.Text = C5
+        C6 = 100
+        lblCash6.Text = C6
+    End Sub
+
+    Private Sub ContentsMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsMenu.Click
+        ' Opens the help file named by DG2Help's HelpNamespace, with this form as parent.
+        Help.ShowHelp(Me, DG2Help.HelpNamespace)
+    End Sub
+
+    Private Sub AboutMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenu.Click     'launch about dialog
+        About.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Marks which player is current by enabling exactly one player label. The scoring handlers
+    ''' read that enabled label to decide whose column to fill. A count outside 1 to 6 leaves
+    ''' every player disabled and the turn text unchanged.
+    ''' </summary>
+    Sub ActivatePlayer(ByVal count As Integer)
+
+        ' Every label is disabled first so that a previously active player cannot stay enabled
+        ' next to the new one.
+        lblPlayer1.Enabled = False          'deactivate all players
+        lblPlayer2.Enabled = False
+        lblPlayer3.Enabled = False
+        lblPlayer4.Enabled = False
+        lblPlayer5.Enabled = False
+        lblPlayer6.Enabled = False
+
+        Select Case count
+            Case 1
+                lblPlayer1.Enabled = True       'activate player 1
+                lblPlayersTurn.Text = lblPlayer1.Text & " - ROLL DICE."
+            Case 2
+                lblPlayer2.Enabled = True       'activate player 2
+                lblPlayersTurn.Text = lblPlayer2.Text & " - ROLL DICE."
+            Case 3
+                lblPlayer3.Enabled = True       'activate player 3
+                lblPlayersTurn.Text = lblPlayer3.Text & " - ROLL DICE."
+            Case 4
+                lblPlayer4.Enabled = True       'activate player 4
+                lblPlayersTurn.Text = lblPlayer4.Text & " - ROLL DICE."
+            Case 5
+                lblPlayer5.Enabled = True       'activate player 5
+                lblPlayersTurn.Text = lblPlayer5.Text & " - ROLL DICE."
+            Case 6
+                lblPlayer6.Enabled = True       'activate player 6
+                lblPlayersTurn.Text = lblPlayer6.Text & " - ROLL DICE."
+        End Select
+
+    End Sub
+
+
+
+    ''' <summary>
+    ''' Switches to discard mode only when all six keep boxes are checked. Any unchecked box
+    ''' leaves the state untouched.
+    ''' </summary>
+    Private Sub AnalyzeCheckBoxes()
+        If chkKeep1.Checked = True And chkKeep2.Checked = True And chkKeep3.Checked = True Then
+            If chkKeep4.Checked = True And chkKeep5.Checked = True And chkKeep6.Checked = True Then
+                ClickFlag = 1
+                KeepFlag = 1
+                ' Roll is zeroed and the roll button disabled, so no roll can happen until a
+                ' pair is discarded.
+                Roll = 0
+                btnRoll.Enabled = False
+                lblPlayersTurn.Text = "Discard one pair."
+                lblWinner.Text = "Click on the white die."
+                ' Enabling the first six dice images lets a click on a die perform the
+                ' discard.
+                imgDice1.Enabled = True
+                imgDice2.Enabled = True
+                imgDice3.Enabled = True
+                imgDice4.Enabled = True
+                imgDice5.Enabled = True
+                imgDice6.Enabled = True
+
+            End If
+        End If
+
+    End Sub
+
+    Public Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click       'scoring 1's
+        Dim Count As Integer
+        Count = 0
+        ' Die k is paired only with die k+6. A face scores only when both dice of a pair show
+        ' it, and each matching pair adds 2 because it holds two dice. A lone 1 in an
+        ' unmatched pair scores nothing.
+        If Dice1 = 1 And Dice7 = 1 Then
+            Count = Count + 2
+        End If
+        If Dice2 = 1 And Dice8 = 1 Then
+            Count = Count + 2
+        End If
+        If Dice3 = 1 And Dice9 = 1 Then
+            Count = Count + 2
+        End If
+        If Dice4 = 1 And Dice10 = 1 Then
+            Count = Count + 2
+        End If
+        If Dice5 = 1 And Dice11 = 1 Then
+            Count = Count + 2
+        End If
+        If Dice6 = 1 And Dice12 = 1 Then
+            Count = Count + 2
+        End If
+        DiceScore = Count
+        L1 = DiceScore
+        ' The score goes to whichever player label is enabled. ActivatePlayer leaves at most
+        ' one enabled, so normally only the current player's cell changes. If none is enabled,
+        ' L1 is still set but no cell is written.
+        If lblPlayer1.Enabled = True Then
+            lbl1_1.Text = L1
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_1.Text = L1
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_1.Text = L1
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_1.Text = L1
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_1.Text = L1
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_1.Text = L1
+        End If
+        ' DiceScore is cleared after every column so the next scoring starts from zero.
+        DiceScore = 0
+        ' The buttons are turned off before the turn moves on, so the same roll cannot be
+        ' scored in a second column.
+        ButtonsOff()
+        ' Totals are recomputed before IncrementPlayer, while the scoring player's label is
+        ' still the enabled one.
+        TotalScore()
+        ' While LastTurn is nonzero the turn neither resets nor passes on, and the current
+        ' player stays enabled.
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+
+    Public Sub btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.Click       'scoring 2's
+        Dim Count As Integer
+        Count = 0
+        If Dice1 = 2 And Dice7 = 2 Then
+            Count = Count + 2
+        End If
+        If Dice2 = 2 And Dice8 = 2 Then
+            Count = Count + 2
+        End If
+        If Dice3 = 2 And Dice9 = 2 Then
+            Count = Count + 2
+        End If
+        If Dice4 = 2 And Dice10 = 2 Then
+            Count = Count + 2
+        End If
+        If Dice5 = 2 And Dice11 = 2 Then
+            Count = Count + 2
+        End If
+        If Dice6 = 2 And Dice12 = 2 Then
+            Count = Count + 2
+        End If
+        ' Count holds dice, not pairs, so the column is dice times face. For example, three
+        ' matching pairs of 2s give Count 6 and a score of 12. The highest possible value, all
+        ' six pairs of 6s, gives 12 * 6 = 72.
+        DiceScore = Count * 2
+        L2 = DiceScore
+        If lblPlayer1.Enabled = True Then
+            lbl1_2.Text = L2
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_2.Text = L2
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_2.Text = L2
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_2.Text = L2
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_2.Text = L2
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_2.Text = L2
+        End If
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+
+    Public Sub btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3.Click       'scoring 3's
+        Dim Count As Integer
+        Count = 0
+        If Dice1 = 3 And Dice7 = 3 Then
+            Count = Count + 2
+        End If
+        If Dice2 = 3 And Dice8 = 3 Then
+            Count = Count + 2
+        End If
+        If Dice3 = 3 And Dice9 = 3 Then
+            Count = Count + 2
+        End If
+        If Dice4 = 3 And Dice10 = 3 Then
+            Count = Count + 2
+        End If
+        If Dice5 = 3 And Dice11 = 3 Then
+            Count = Count + 2
+        End If
+        If Dice6 = 3 And Dice12 = 3 Then
+            Count = Count + 2
+        End If
+        DiceScore = Count * 3
+        L3 = DiceScore
+        If lblPlayer1.Enabled = True Then
+            lbl1_3.Text = L3
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_3.Text = L3
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_3.Text = L3
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_3.Text = L3
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_3.Text = L3
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_3.Text = L3
+        End If
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+
+    Public Sub btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn4.Click       'scoring 4's
+        Dim Count As Integer
+        Count = 0
+        If Dice1 = 4 And Dice7 = 4 Then
+            Count = Count + 2
+        End If
+        If Dice2 = 4 And Dice8 = 4 Then
+            Count = Count + 2
+        End If
+        If Dice3 = 4 And Dice9 = 4 Then
+            Count = Count + 2
+        End If
+        If Dice4 = 4 And Dice10 = 4 Then
+            Count = Count + 2
+        End If
+        If Dice5 = 4 And Dice11 = 4 Then
+            Count = Count + 2
+        End If
+        If Dice6 = 4 And Dice12 = 4 Then
+            Count = Count + 2
+        End If
+        DiceScore = Count * 4
+        L4 = DiceScore
+        If lblPlayer1.Enabled = True Then
+            lbl1_4.Text = L4
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_4.Text = L4
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_4.Text = L4
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_4.Text = L4
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_4.Text = L4
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_4.Text = L4
+        End If
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+
+    Private Sub btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn5.Click       'scoring 5's
+        Dim Count As Integer
+        Count = 0
+        If Dice1 = 5 And Dice7 = 5 Then
+            Count = Count + 2
+        End If
+        If Dice2 = 5 And Dice8 = 5 Then
+            Count = Count + 2
+        End If
+        If Dice3 = 5 And Dice9 = 5 Then
+            Count = Count + 2
+        End If
+        If Dice4 = 5 And Dice10 = 5 Then
+            Count = Count + 2
+        End If
+        If Dice5 = 5 And Dice11 = 5 Then
+            Count = Count + 2
+        End If
+        If Dice6 = 5 And Dice12 = 5 Then
+            Count = Count + 2
+        End If
+        DiceScore = Count * 5
+        L5 = DiceScore
+        If lblPlayer1.Enabled = True Then
+            lbl1_5.Text = L5
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_5.Text = L5
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_5.Text = L5
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_5.Text = L5
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_5.Text = L5
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_5.Text = L5
+        End If
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+
+    Private Sub btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn6.Click       'scoring 6's
+        Dim Count As Integer
+        Count = 0
+        If Dice1 = 6 And Dice7 = 6 Then
+            Count = Count + 2
+        End If
+        If Dice2 = 6 And Dice8 = 6 Then
+            Count = Count + 2
+        End If
+        If Dice3 = 6 And Dice9 = 6 Then
+            Count = Count + 2
+        End If
+        If Dice4 = 6 And Dice10 = 6 Then
+            Count = Count + 2
+        End If
+        If Dice5 = 6 And Dice11 = 6 Then
+            Count = Count + 2
+        End If
+        If Dice6 = 6 And Dice12 = 6 Then
+            Count = Count + 2
+        End If
+        DiceScore = Count * 6
+        L6 = DiceScore
+        If lblPlayer1.Enabled = True Then
+            lbl1_6.Text = L6
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_6.Text = L6
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_6.Text = L6
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_6.Text = L6
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_6.Text = L6
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_6.Text = L6
+        End If
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+
+    ' Score PAIRS
+    Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        'check for instance of pair
+        Pairs()
+        Dim SumPairs1 As Integer
+        Dim SumPairs2 As Integer
+        ' A nonzero Joker scores the column even without the required pairs. The result of the
+        ' earlier Pairs call is not kept; the pairs are counted again here.
+        If Pairs() >= 2 Or Joker > 0 Then      'if a pair is detected
+            ' Both sums cover every die whether or not it is in a matched pair, so the score
+            ' is the total of all twelve dice. For example, six pairs of 3 and 4 score 6*3 +
+            ' 6*4 = 42.
+            SumPairs1 = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6       'add up all non-pair dice
+            SumPairs2 = Dice7 + Dice8 + Dice9 + Dice10 + Dice11 + Dice12    'add up all pair dice
+            DiceScore = SumPairs1 + SumPairs2   'add up all dice
+            L1P = DiceScore                     'assign score to pair column
+        End If
+        If lblPlayer1.Enabled = True Then
+            lbl1_1pair.Text = L1P
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_1pair.Text = L1P
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_1pair.Text = L1P
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_1pair.Text = L1P
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_1pair.Text = L1P
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_1pair.Text = L1P
+        End If
+        ' Joker is cleared after any pair column is scored, so one Joker applies to a single
+        ' column.
+        Joker = 0
+        DiceScore = 0                           'reset for next throw
+        ButtonsOff()                            'deactivate buttons
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+    'count matching pairs
+    Function Pairs() As Integer
+        'check for pair instance
+        Dim count As Integer
+        ' Counts the positions k from 1 to 6 where die k and die k+6 show the same face from 1
+        ' to 6, so the result runs from 0 to 6. Faces outside 1 to 6 never count. For example,
+        ' dice 1-6 = 3,3,5,2,6,1 and dice 7-12 = 3,4,5,2,1,1 match at positions 1, 3, 4 and 6,
+        ' giving 4.
+        count = 0
+        If Dice1 = 1 And Dice7 = 1 Then
+            count = count + 1
+        End If
+        If Dice2 = 1 And Dice8 = 1 Then
+            count = count + 1
+        End If
+        If Dice3 = 1 And Dice9 = 1 Then
+            count = count + 1
+        End If
+        If Dice4 = 1 And Dice10 = 1 Then
+            count = count + 1
+        End If
+        If Dice5 = 1 And Dice11 = 1 Then
+            count = count + 1
+        End If
+        If Dice6 = 1 And Dice12 = 1 Then
+            count = count + 1
+        End If
+        If Dice1 = 2 And Dice7 = 2 Then
+            count = count + 1
+        End If
+        If Dice2 = 2 And Dice8 = 2 Then
+            count = count + 1
+        End If
+        If Dice3 = 2 And Dice9 = 2 Then
+            count = count + 1
+        End If
+        If Dice4 = 2 And Dice10 = 2 Then
+            count = count + 1
+        End If
+        If Dice5 = 2 And Dice11 = 2 Then
+            count = count + 1
+        End If
+        If Dice6 = 2 And Dice12 = 2 Then
+            count = count + 1
+        End If
+        If Dice1 = 3 And Dice7 = 3 Then
+            count = count + 1
+        End If
+        If Dice2 = 3 And Dice8 = 3 Then
+            count = count + 1
+        End If
+        If Dice3 = 3 And Dice9 = 3 Then
+            count = count + 1
+        End If
+        If Dice4 = 3 And Dice10 = 3 Then
+            count = count + 1
+        End If
+        If Dice5 = 3 And Dice11 = 3 Then
+            count = count + 1
+        End If
+        If Dice6 = 3 And Dice12 = 3 Then
+            count = count + 1
+        End If
+        If Dice1 = 4 And Dice7 = 4 Then
+            count = count + 1
+        End If
+        If Dice2 = 4 And Dice8 = 4 Then
+            count = count + 1
+        End If
+        If Dice3 = 4 And Dice9 = 4 Then
+            count = count + 1
+        End If
+        If Dice4 = 4 And Dice10 = 4 Then
+            count = count + 1
+        End If
+        If Dice5 = 4 And Dice11 = 4 Then
+            count = count + 1
+        End If
+        If Dice6 = 4 And Dice12 = 4 Then
+            count = count + 1
+        End If
+        If Dice1 = 5 And Dice7 = 5 Then
+            count = count + 1
+        End If
+        If Dice2 = 5 And Dice8 = 5 Then
+            count = count + 1
+        End If
+        If Dice3 = 5 And Dice9 = 5 Then
+            count = count + 1
+        End If
+        If Dice4 = 5 And Dice10 = 5 Then
+            count = count + 1
+        End If
+        If Dice5 = 5 And Dice11 = 5 Then
+            count = count + 1
+        End If
+        If Dice6 = 5 And Dice12 = 5 Then
+            count = count + 1
+        End If
+        If Dice1 = 6 And Dice7 = 6 Then
+            count = count + 1
+        End If
+        If Dice2 = 6 And Dice8 = 6 Then
+            count = count + 1
+        End If
+        If Dice3 = 6 And Dice9 = 6 Then
+            count = count + 1
+        End If
+        If Dice4 = 6 And Dice10 = 6 Then
+            count = count + 1
+        End If
+        If Dice5 = 6 And Dice11 = 6 Then
+            count = count + 1
+        End If
+        If Dice6 = 6 And Dice12 = 6 Then
+            count = count + 1
+        End If
+        Return count
+    End Function
+    'score two pairs
+    Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        'check for instance of pair
+        Pairs()
+        Dim SumPairs1 As Integer
+        Dim SumPairs2 As Integer
+        ' Needs at least three matching positions, or a Joker.
+        If Pairs() >= 3 Or Joker > 0 Then      'if three pairs are detected
+            SumPairs1 = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6       'add up all non-pair dice
+            SumPairs2 = Dice7 + Dice8 + Dice9 + Dice10 + Dice11 + Dice12    'add up all pair dice
+            DiceScore = SumPairs1 + SumPairs2   'add up all dice
+            L2P = DiceScore                     'assign score to pair column
+        End If
+        If lblPlayer1.Enabled = True Then
+            lbl1_2pairs.Text = L2P
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_2pairs.Text = L2P
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_2pairs.Text = L2P
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_2pairs.Text = L2P
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_2pairs.Text = L2P
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_2pairs.Text = L2P
+        End If
+        Joker = 0
+        DiceScore = 0                           'reset for next throw
+        ButtonsOff()                            'deactivate buttons
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+    'score 3 of a kind
+    Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        'check for instance of pair
+        Pairs()
+        Dim SumPairs1 As Integer
+        Dim SumPairs2 As Integer
+        ' Needs at least four matching positions, or a Joker.
+        If Pairs() >= 4 Or Joker > 0 Then      'if three of a kind is detected
+            SumPairs1 = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6       'add up all non-pair dice
+            SumPairs2 = Dice7 + Dice8 + Dice9 + Dice10 + Dice11 + Dice12    'add up all pair dice
+            DiceScore = SumPairs1 + SumPairs2   'add up all dice
+            L3K = DiceScore                     'assign score to 3 of a kind column
+        End If
+        If lblPlayer1.Enabled = True Then
+            lbl1_3kind.Text = L3K
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_3kind.Text = L3K
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_3kind.Text = L3K
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_3kind.Text = L3K
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_3kind.Text = L3K
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_3kind.Text = L3K
+        End If
+        Joker = 0
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()           'move to next player
+        End If
+    End Sub
+    'score four of a kind
+    Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        'check for instance of pair
+        Pairs()
+        Dim SumPairs1 As Integer
+        Dim SumPairs2 As Integer
+        ' Needs exactly five matching positions, or a Joker. Six matching positions make Pairs
+        ' return 6, which does not meet this test.
+        If Pairs() = 5 Or Joker > 0 Then      'if five pairs are detected
+            SumPairs1 = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6       'add up all non-pair dice
+            SumPairs2 = Dice7 + Dice8 + Dice9 + Dice10 + Dice11 + Dice12    'add up all pair dice
+            DiceScore = SumPairs1 + SumPairs2   'add up all dice
+            L4K = DiceScore                     'assign score to 4 of a kind column
+        End If
+        If lblPlayer1.Enabled = True Then
+            lbl1_4kind.Text = L4K
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_4kind.Text = L4K
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_4kind.Text = L4K
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_4kind.Text = L4K
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_4kind.Text = L4K
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_4kind.Text = L4K
+        End If
+        Joker = 0
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()           'move to next player
+        End If
+    End Sub
+    'score full house
+    Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        ' Only the value from the second Kind call is stored. Kind runs twice, so anything it
+        ' changes happens twice.
+        Kind(2)
+        LFH = Kind(2)                 'assign score to full house column
+        If lblPlayer1.Enabled = True Then
+            lbl1_house.Text = LFH
+        End If
+        If lblPlayer2.Enabled = True Then
+            lbl2_house.Text = LFH
+        End If
+        If lblPlayer3.Enabled = True Then
+            lbl3_house.Text = LFH
+        End If
+        If lblPlayer4.Enabled = True Then
+            lbl4_house.Text = LFH
+        End If
+        If lblPlayer5.Enabled = True Then
+            lbl5_house.Text = LFH
+        End If
+        If lblPlayer6.Enabled = True Then
+            lbl6_house.Text = LFH
+        End If
+        ' Joker is cleared here even though this column never reads it, so scoring a full
+        ' house uses up any pending Joker.
+        Joker = 0
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()           'move to next player
+        End If
+    End Sub
+
+#End Region
+
+End Class

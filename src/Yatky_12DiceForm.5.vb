@@ -1,0 +1,581 @@
+Partial Public Class Yatky_12DiceForm
+    Inherits System.Windows.Forms.Form
+
+#Region "Check Forms"
+
+    ''' <summary>
+    ''' Enables the scoring button for each category that player 1 has not filled yet, using an
+    ''' empty label as "not filled". It only ever enables buttons. Buttons for filled categories
+    ''' keep whatever state they already had, so any disabling has to happen before this is called.
+    ''' </summary>
+    Private Sub Check1()
+        If lbl1_1.Text = "" Then btn1.Enabled = True
+        If lbl1_2.Text = "" Then btn2.Enabled = True
+        If lbl1_3.Text = "" Then btn3.Enabled = True
+        If lbl1_4.Text = "" Then btn4.Enabled = True
+        If lbl1_5.Text = "" Then btn5.Enabled = True
+        If lbl1_6.Text = "" Then btn6.Enabled = True
+
+        If lbl1_1pair.Text = "" Then Button1.Enabled = True
+        If lbl1_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl1_3kind.Text = "" Then Button3.Enabled = True
+        If lbl1_4kind.Text = "" Then Button4.Enabled = True
+        If lbl1_house.Text = "" Then Button5.Enabled = True
+        If lbl1_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl1_straight.Text = "" Then Button7.Enabled = True
+        If lbl1_chance.Text = "" Then Button8.Enabled = True
+        If lbl1_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Same rule as Check1, applied to player 2's column.
+    ''' </summary>
+    Public Sub Check2()
+        If lbl2_1.Text = "" Then btn1.Enabled = True
+        If lbl2_2.Text = "" Then btn2.Enabled = True
+        If lbl2_3.Text = "" Then btn3.Enabled = True
+        If lbl2_4.Text = "" Then btn4.Enabled = True
+        If lbl2_5.Text = "" Then btn5.Enabled = True
+        If lbl2_6.Text = "" Then btn6.Enabled = True
+
+        If lbl2_1pair.Text = "" Then Button1.Enabled = True
+        If lbl2_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl2_3kind.Text = "" Then Button3.Enabled = True
+        If lbl2_4kind.Text = "" Then Button4.Enabled = True
+        If lbl2_house.Text = "" Then Button5.Enabled = True
+        If lbl2_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl2_straight.Text = "" Then Button7.Enabled = True
+        If lbl2_chance.Text = "" Then Button8.Enabled = True
+        If lbl2_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Same rule as Check1, applied to player 3's column.
+    ''' </summary>
+    Public Sub Check3()
+        If lbl3_1.Text = "" Then btn1.Enabled = True
+        If lbl3_2.Text = "" Then btn2.Enabled = True
+        If lbl3_3.Text = "" Then btn3.Enabled = True
+        If lbl3_4.Text = "" Then btn4.Enabled = True
+        If lbl3_5.Text = "" Then btn5.Enabled = True
+        If lbl3_6.Text = "" Then btn6.Enabled = True
+
+        If lbl3_1pair.Text = "" Then Button1.Enabled = True
+        If lbl3_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl3_3kind.Text = "" Then Button3.Enabled = True
+        If lbl3_4kind.Text = "" Then Button4.Enabled = True
+        If lbl3_house.Text = "" Then Button5.Enabled = True
+        If lbl3_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl3_straight.Text = "" Then Button7.Enabled = True
+        If lbl3_chance.Text = "" Then Button8.Enabled = True
+        If lbl3_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Same rule as Check1, applied to player 4's column.
+    ''' </summary>
+    Public Sub Check4()
+        If lbl4_1.Text = "" Then btn1.Enabled = True
+        If lbl4_2.Text = "" Then btn2.Enabled = True
+        If lbl4_3.Text = "" Then btn3.Enabled = True
+        If lbl4_4.Text = "" Then btn4.Enabled = True
+        If lbl4_5.Text = "" Then btn5.Enabled = True
+        If lbl4_6.Text = "" Then btn6.Enabled = True
+
+        If lbl4_1pair.Text = "" Then Button1.Enabled = True
+        If lbl4_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl4_3kind.Text = "" Then Button3.Enabled = True
+        If lbl4_4kind.Text = "" Then Button4.Enabled = True
+        If lbl4_house.Text = "" Then Button5.Enabled = True
+        If lbl4_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl4_straight.Text = "" Then Button7.Enabled = True
+        If lbl4_chance.Text = "" Then Button8.Enabled = True
+        If lbl4_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Same rule as Check1, applied to player 5's column.
+    ''' </summary>
+    Public Sub Check5()
+        If lbl5_1.Text = "" Then btn1.Enabled = True
+        If lbl5_2.Text = "" Then btn2.Enabled = True
+        If lbl5_3.Text = "" Then btn3.Enabled = True
+        If lbl5_4.Text = "" Then btn4.Enabled = True
+        If lbl5_5.Text = "" Then btn5.Enabled = True
+        If lbl5_6.Text = "" Then btn6.Enabled = True
+
+        If lbl5_1pair.Text = "" Then Button1.Enabled = True
+        If lbl5_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl5_3kind.Text = "" Then Button3.Enabled = True
+        If lbl5_4kind.Text = "" Then Button4.Enabled = True
+        If lbl5_house.Text = "" Then Button5.Enabled = True
+        If lbl5_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl5_straight.Text = "" Then Button7.Enabled = True
+        If lbl5_chance.Text = "" Then Button8.Enabled = True
+        If lbl5_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Same rule as Check1, applied to player 6's column.
+    ''' </summary>
+    Public Sub Check6()
+        If lbl6_1.Text = "" Then btn1.Enabled = True
+        If lbl6_2.Text = "" Then btn2.Enabled = True
+        If lbl6_3.Text = "" Then btn3.Enabled = True
+        If lbl6_4.Text = "" Then btn4.Enabled = True
+        If lbl6_5.Text = "" Then btn5.Enabled = True
+        If lbl6_6.Text = "" Then btn6.Enabled = True
+
+        If lbl6_1pair.Text = "" Then Button1.Enabled = True
+        If lbl6_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl6_3kind.Text = "" Then Button3.Enabled = True
+        If lbl6_4kind.Text = "" Then Button4.Enabled = True
+        If lbl6_house.Text = "" Then Button5.Enabled = True
+        If lbl6_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl6_straight.Text = "" Then Button7.Enabled = True
+        If lbl6_chance.Text = "" Then Button8.Enabled = True
+        If lbl6_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Scans the dice digits in DiceRolled for a value that appears at least three times and scores
+    ''' it through ComputeDiceScore with that value and its count. If no value reaches three,
+    ''' nothing is scored.
+    ''' </summary>
+    Public Sub CheckForDuplicates()
+        Dim i As Integer
+        Dim j As Integer
+        Dim k As Integer
+        Dim X As Integer
+        Dim Test As Integer = 0
+        Dim Dice1 As Integer
+        For k = 1 To DiceCount
+            X = 1
+            ' Mid is 1-based, so positions run from 1 to DiceCount. Each character is converted
+            ' implicitly to Integer, so DiceRolled must hold only digits or this conversion
+            ' throws.
+            Dice1 = Mid(DiceRolled, k, 1)
+            ' Only later positions are compared. The count for the first position of a value is
+            ' therefore its full count in the roll. Later positions of the same value see a
+            ' smaller count.
+            For j = (k + 1) To DiceCount
+                i = Mid(DiceRolled, j, 1)
+                If i = Dice1 Then
+                    ' Test is only set on a match, but whenever X reaches 3 it equals Dice1 for
+                    ' this k.
+                    Test = Dice1
+                    X = X + 1
+                End If
+            Next
+            ' Stops at the first value found with three or more, so only one value is scored per
+            ' call. For "35533", k=1 gives 3 with X=3 and the 5s are never tested.
+            If X >= 3 Then Exit For
+        Next
+        ' When the scan finishes without Exit For, X is left from the last position, where the
+        ' inner loop is empty and X is 1. So this fires only after an early exit. With DiceCount
+        ' of zero the loop never runs, X stays 0 and nothing is scored.
+        If X >= 3 Then ComputeDiceScore(Test, X)
+    End Sub
+
+    ''' <summary>
+    ''' A player's table is checked only while that player's label is enabled. If more than one
+    ''' label is enabled, the checks combine. A button then ends up enabled when the category is
+    ''' empty for any of those players.
+    ''' </summary>
+    Public Sub CheckHand()
+        If lblPlayer1.Enabled = True Then Check1()
+        If lblPlayer2.Enabled = True Then Check2()
+        If lblPlayer3.Enabled = True Then Check3()
+        If lblPlayer4.Enabled = True Then Check4()
+        If lblPlayer5.Enabled = True Then Check5()
+        If lblPlayer6.Enabled = True Then Check6()
+    End Sub
+#End Region
+
+#Region "Check Boxes"
+
+    Public Sub chkKeep1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKeep1.Click
+        Dim i As Integer
+        ' While ClickFlag is 1 the click is ignored entirely, so neither KeepFlag nor the box
+        ' analysis changes.
+        If ClickFlag = 1 Then Exit Sub
+        Select Case i
+            Case 1
+                imgDice1.Image = My.Resources.Dice1
+                Dice1 = 1
+            Case 2
+                imgDice1.Image = My.Resources.Dice2
+                Dice1 = 2
+            Case 3
+                imgDice1.Image = My.Resources.Dice3
+                Dice1 = 3
+            Case 4
+                imgDice1.Image = My.Resources.Dice4
+                Dice1 = 4
+            Case 5
+                imgDice1.Image = My.Resources.Dice5
+                Dice1 = 5
+            Case 6
+                imgDice1.Image = My.Resources.Dice6
+                Dice1 = 6
+        End Select
+        ' KeepFlag counts keep-box clicks that got past the ClickFlag guard, before
+        ' AnalyzeCheckBoxes runs.
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKeep2.Click
+        Dim i As Integer
+        ' Same ClickFlag guard as the first keep box.
+        If ClickFlag = 1 Then Exit Sub
+        Select Case i
+            Case 1
+                imgDice2.Image = My.Resources.Dice1
+                Dice2 = 1
+            Case 2
+                imgDice2.Image = My.Resources.Dice2
+                Dice2 = 2
+            Case 3
+                imgDice2.Image = My.Resources.Dice3
+                Dice2 = 3
+            Case 4
+                imgDice2.Image = My.Resources.Dice4
+                Dice2 = 4
+            Case 5
+                imgDice2.Image = My.Resources.Dice5
+                Dice2 = 5
+            Case 6
+                imgDice2.Image = My.Resources.Dice6
+                Dice2 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKeep3.Click
+        Dim i As Integer
+        ' Same ClickFlag guard as the first keep box.
+        If ClickFlag = 1 Then Exit Sub
+        Select Case i
+            Case 1
+                imgDice3.Image = My.Resources.Dice1
+                Dice3 = 1
+            Case 2
+                imgDice3.Image = My.Resources.Dice2
+                Dice3 = 2
+            Case 3
+                imgDice3.Image = My.Resources.Dice3
+                Dice3 = 3
+            Case 4
+                imgDice3.Image = My.Resources.Dice4
+                Dice3 = 4
+            Case 5
+                imgDice3.Image = My.Resources.Dice5
+                Dice3 = 5
+            Case 6
+                imgDice3.Image = My.Resources.Dice6
+                Dice3 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKeep4.Click
+        Dim i As Integer
+        ' Same ClickFlag guard as the first keep box.
+        If ClickFlag = 1 Then Exit Sub
+        Select Case i
+            Case 1
+                imgDice4.Image = My.Resources.Dice1
+                Dice4 = 1
+            Case 2
+                imgDice4.Image = My.Resources.Dice2
+                Dice4 = 2
+            Case 3
+                imgDice4.Image = My.Resources.Dice3
+                Dice4 = 3
+            Case 4
+                imgDice4.Image = My.Resources.Dice4
+                Dice4 = 4
+            Case 5
+                imgDice4.Image = My.Resources.Dice5
+                Dice4 = 5
+            Case 6
+                imgDice4.Image = My.Resources.Dice6
+                Dice4 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKeep5.Click
+        Dim i As Integer
+        ' Same ClickFlag guard as the first keep box.
+        If ClickFlag = 1 Then Exit Sub
+        Select Case i
+            Case 1
+                imgDice5.Image = My.Resources.Dice1
+                Dice5 = 1
+            Case 2
+                imgDice5.Image = My.Resources.Dice2
+                Dice5 = 2
+            Case 3
+                imgDice5.Image = My.Resources.Dice3
+                Dice5 = 3
+            Case 4
+                imgDice5.Image = My.Resources.Dice4
+                Dice5 = 4
+            Case 5
+                imgDice5.Image = My.Resources.Dice5
+                Dice5 = 5
+            Case 6
+                imgDice5.Image = My.Resources.Dice6
+                Dice5 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKeep6.Click
+        Dim i As Integer
+        ' Same ClickFlag guard as the first keep box.
+        If ClickFlag = 1 Then Exit Sub
+        Select Case i
+            Case 1
+                imgDice6.Image = My.Resources.Dice1
+                Dice6 = 1
+            Case 2
+                imgDice5.Image = My.Resources.Dice2
+                Dice6 = 2
+            Case 3
+                imgDice5.Image = My.Resources.Dice3
+                Dice6 = 3
+            Case 4
+                imgDice6.Image = My.Resources.Dice4
+                Dice6 = 4
+            Case 5
+                imgDice6.Image = My.Resources.Dice5
+                Dice6 = 5
+            Case 6
+                imgDice6.Image = My.Resources.Dice6
+                Dice6 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+#End Region
+
+#Region "ClearScores & ClearTable"
+    ''' <summary>
+    ''' Unchecks all six player-count menu items.
+    ''' </summary>
+    Public Sub ClearPlayerCheckmarks()
+        OneMenu.Checked = False
+        TwoMenu.Checked = False
+        ThreeMenu.Checked = False
+        FourMenu.Checked = False
+        FiveMenu.Checked = False
+        SixMenu.Checked = False
+    End Sub
+
+    ''' <summary>
+    ''' Resets everything for a new match. The per-game table is emptied through ClearTable, and
+    ''' then the running totals, the W values and the ranks for all six players are reset as well.
+    ''' </summary>
+    Public Sub ClearScores()
+        lblGame.Text = G
+        lblWinner.ForeColor = Color.Green
+        ResetTurn()
+        ClearTable()
+        lblScore1.Text = ""
+        ' The W labels are emptied and set back to red for each player.
+        lblW1.Text = ""
+        lblW1.ForeColor = Color.Red
+        lblScore2.Text = ""
+        lblW2.Text = ""
+        lblW2.ForeColor = Color.Red
+        lblScore3.Text = ""
+        lblW3.Text = ""
+        lblW3.ForeColor = Color.Red
+        lblScore4.Text = ""
+        lblW4.Text = ""
+        lblW4.ForeColor = Color.Red
+        lblScore5.Text = ""
+        lblW5.Text = ""
+        lblW5.ForeColor = Color.Red
+        lblScore6.Text = ""
+        lblW6.Text = ""
+        lblW6.ForeColor = Color.Red
+        S1 = 0
+        W1 = 0
+        ' Every player starts at rank 1, so all players show as tied until scores differ.
+        R1 = 1
+        lblRank1.Text = R1
+        S2 = 0
+        W2 = 0
+        R2 = 1
+        lblRank2.Text = R2
+        S3 = 0
+        W3 = 0
+        R3 = 1
+        lblRank3.Text = R3
+        S4 = 0
+        W4 = 0
+        R4 = 1
+        lblRank4.Text = R4
+        S5 = 0
+        W5 = 0
+        R5 = 1
+        lblRank5.Text = R5
+        S6 = 0
+        W6 = 0
+        R6 = 1
+        lblRank6.Text = R6
+        Y1 = 0
+        Y2 = 0
+        Y3 = 0
+        Y4 = 0
+        Y5 = 0
+        Y6 = 0
+    End Sub
+
+    ''' <summary>
+    ''' Empties every category and subtotal label for all six players. Check1 to Check6 treat an
+    ''' empty label as an open category, so after this every category can be chosen again.
+    ''' </summary>
+    Public Sub ClearTable()
+        lbl1_1.Text = ""
+        lbl2_1.Text = ""
+        lbl3_1.Text = ""
+        lbl4_1.Text = ""
+        lbl5_1.Text = ""
+        lbl6_1.Text = ""
+        lbl1_2.Text = ""
+        lbl2_2.Text = ""
+        lbl3_2.Text = ""
+        lbl4_2.Text = ""
+        lbl5_2.Text = ""
+        lbl6_2.Text = ""
+        lbl1_3.Text = ""
+        lbl2_3.Text = ""
+        lbl3_3.Text = ""
+        lbl4_3.Text = ""
+        lbl5_3.Text = ""
+        lbl6_3.Text = ""
+        lbl1_4.Text = ""
+        lbl2_4.Text = ""
+        lbl3_4.Text = ""
+        lbl4_4.Text = ""
+        lbl5_4.Text = ""
+        lbl6_4.Text = ""
+        lbl1_5.Text = ""
+        lbl2_5.Text = ""
+        lbl3_5.Text = ""
+        lbl4_5.Text = ""
+        lbl5_5.Text = ""
+        lbl6_5.Text = ""
+        lbl1_6.Text = ""
+        lbl2_6.Text = ""
+        lbl3_6.Text = ""
+        lbl4_6.Text = ""
+        lbl5_6.Text = ""
+        lbl6_6.Text = ""
+        lbl1_1pair.Text = ""
+        lbl2_1pair.Text = ""
+        lbl3_1pair.Text = ""
+        lbl4_1pair.Text = ""
+        lbl5_1pair.Text = ""
+        lbl6_1pair.Text = ""
+        lbl1_2pairs.Text = ""
+        lbl2_2pairs.Text = ""
+        lbl3_2pairs.Text = ""
+        lbl4_2pairs.Text = ""
+        lbl5_2pairs.Text = ""
+        lbl6_2pairs.Text = ""
+        lbl1_3kind.Text = ""
+        lbl2_3kind.Text = ""
+        lbl3_3kind.Text = ""
+        lbl4_3kind.Text = ""
+        lbl5_3kind.Text = ""
+        lbl6_3kind.Text = ""
+        lbl1_4kind.Text = ""
+        lbl2_4kind.Text = ""
+        lbl3_4kind.Text = ""
+        lbl4_4kind.Text = ""
+        lbl5_4kind.Text = ""
+        lbl6_4kind.Text = ""
+        lbl1_house.Text = ""
+        lbl2_house.Text = ""
+        lbl3_house.Text = ""
+        lbl4_house.Text = ""
+        lbl5_house.Text = ""
+        lbl6_house.Text = ""
+        lbl1_sstraight.Text = ""
+        lbl2_sstraight.Text = ""
+        lbl3_sstraight.Text = ""
+        lbl4_sstraight.Text = ""
+        lbl5_sstraight.Text = ""
+        lbl6_sstraight.Text = ""
+        lbl1_straight.Text = ""
+        lbl2_straight.Text = ""
+        lbl3_straight.Text = ""
+        lbl4_straight.Text = ""
+        lbl5_straight.Text = ""
+        lbl6_straight.Text = ""
+        lbl1_chance.Text = ""
+        lbl2_chance.Text = ""
+        lbl3_chance.Text = ""
+        lbl4_chance.Text = ""
+        lbl5_chance.Text = ""
+        lbl6_chance.Text = ""
+        lbl1_yatky.Text = ""
+        lbl2_yatky.Text = ""
+        lbl3_yatky.Text = ""
+        lbl4_yatky.Text = ""
+        lbl5_yatky.Text = ""
+        lbl6_yatky.Text = ""
+        ' The subtotal, bonus and total rows are emptied too, so no sums carry over into the next
+        ' game.
+        lbl1_score1.Text = ""
+        lbl2_score1.Text = ""
+        lbl3_score1.Text = ""
+        lbl4_score1.Text = ""
+        lbl5_score1.Text = ""
+        lbl6_score1.Text = ""
+        lbl1_bonus.Text = ""
+        lbl2_bonus.Text = ""
+        lbl3_bonus.Text = ""
+        lbl4_bonus.Text = ""
+        lbl5_bonus.Text = ""
+        lbl6_bonus.Text = ""
+        lbl1_score2.Text = ""
+        lbl2_score2.Text = ""
+        lbl3_score2.Text = ""
+        lbl4_score2.Text = ""
+        lbl5_score2.Text = ""
+        lbl6_score2.Text = ""
+        lbl1_total.Text = ""
+        lbl2_total.Text = ""
+        lbl3_total.Text = ""
+        lbl4_total.Text = ""
+        lbl5_total.Text = ""
+        lbl6_total.Text = ""
+        ' Hand and Y counters are per game and go back to zero together with the table.
+        Hand1 = 0
+        Hand2 = 0
+        Hand3 = 0
+        Hand4 = 0
+        Hand5 = 0
+        Hand6 = 0
+        Y1 = 0
+        Y2 = 0
+        Y3 = 0
+        Y4 = 0
+        Y5 = 0
+        Y6 = 0
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,276 @@
+Partial Class Yatky_6DiceForm
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart5()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Yatky_6DiceForm))
+        '
+        'imgDice6
+        '
+        Me.imgDice6.TabIndex = 19
+        Me.imgDice6.TabStop = False
+        '
+        'pbYatky
+        '
+        Me.pbYatky.BackgroundImage = Global.ValvoRo.My.Resources.Resources.Yatky
+        Me.pbYatky.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.pbYatky.Location = New System.Drawing.Point(224, 168)
+        Me.pbYatky.Name = "pbYatky"
+        Me.pbYatky.Size = New System.Drawing.Size(240, 56)
+        Me.pbYatky.TabIndex = 18
+        Me.pbYatky.TabStop = False
+        Me.pbYatky.Visible = False
+        '
+        'lblWinner
+        '
+        Me.lblWinner.AutoSize = True
+        Me.lblWinner.BackColor = System.Drawing.Color.White
+        Me.lblWinner.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblWinner.ForeColor = System.Drawing.Color.Green
+        Me.lblWinner.Location = New System.Drawing.Point(344, 256)
+        Me.lblWinner.MaximumSize = New System.Drawing.Size(330, 26)
+        Me.lblWinner.MinimumSize = New System.Drawing.Size(330, 26)
+        Me.lblWinner.Name = "lblWinner"
+        Me.lblWinner.Size = New System.Drawing.Size(330, 26)
+        Me.lblWinner.TabIndex = 17
+        Me.lblWinner.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblPlayersTurn
+        '
+        Me.lblPlayersTurn.AutoSize = True
+        Me.lblPlayersTurn.BackColor = System.Drawing.Color.White
+        Me.lblPlayersTurn.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblPlayersTurn.Location = New System.Drawing.Point(8, 256)
+        Me.lblPlayersTurn.MaximumSize = New System.Drawing.Size(330, 26)
+        Me.lblPlayersTurn.MinimumSize = New System.Drawing.Size(330, 26)
+        Me.lblPlayersTurn.Name = "lblPlayersTurn"
+        Me.lblPlayersTurn.Size = New System.Drawing.Size(330, 26)
+        Me.lblPlayersTurn.TabIndex = 16
+        Me.lblPlayersTurn.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblGuide
+        '
+        Me.lblGuide.AutoSize = True
+        Me.lblGuide.BackColor = System.Drawing.Color.OliveDrab
+        Me.lblGuide.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblGuide.Location = New System.Drawing.Point(176, 224)
+        Me.lblGuide.MaximumSize = New System.Drawing.Size(350, 26)
+        Me.lblGuide.MinimumSize = New System.Drawing.Size(350, 26)
+        Me.lblGuide.Name = "lblGuide"
+        Me.lblGuide.Size = New System.Drawing.Size(350, 26)
+        Me.lblGuide.TabIndex = 15
+        Me.lblGuide.Text = "Click check box above to keep dice:"
+        Me.lblGuide.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'chkKeep5
+        '
+        Me.chkKeep5.AutoSize = True
+        Me.chkKeep5.Enabled = False
+        Me.chkKeep5.Location = New System.Drawing.Point(491, 144)
+        Me.chkKeep5.MaximumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep5.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep5.Name = "chkKeep5"
+        Me.chkKeep5.Size = New System.Drawing.Size(20, 20)
+        Me.chkKeep5.TabIndex = 14
+        Me.chkKeep5.UseVisualStyleBackColor = True
+        '
+        'chkKeep4
+        '
+        Me.chkKeep4.AutoSize = True
+        Me.chkKeep4.Enabled = False
+        Me.chkKeep4.Location = New System.Drawing.Point(387, 144)
+        Me.chkKeep4.MaximumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep4.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep4.Name = "chkKeep4"
+        Me.chkKeep4.Size = New System.Drawing.Size(20, 20)
+        Me.chkKeep4.TabIndex = 13
+        Me.chkKeep4.UseVisualStyleBackColor = True
+        '
+        'chkKeep3
+        '
+        Me.chkKeep3.AutoSize = True
+        Me.chkKeep3.Enabled = False
+        Me.chkKeep3.Location = New System.Drawing.Point(283, 144)
+        Me.chkKeep3.MaximumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep3.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep3.Name = "chkKeep3"
+        Me.chkKeep3.Size = New System.Drawing.Size(20, 20)
+        Me.chkKeep3.TabIndex = 12
+        Me.chkKeep3.UseVisualStyleBackColor = True
+        '
+        'chkKeep2
+        '
+        Me.chkKeep2.AutoSize = True
+        Me.chkKeep2.Enabled = False
+        Me.chkKeep2.Location = New System.Drawing.Point(179, 144)
+        Me.chkKeep2.MaximumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep2.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep2.Name = "chkKeep2"
+        Me.chkKeep2.Size = New System.Drawing.Size(20, 20)
+        Me.chkKeep2.TabIndex = 11
+        Me.chkKeep2.UseVisualStyleBackColor = True
+        '
+        'chkKeep1
+        '
+        Me.chkKeep1.AutoSize = True
+        Me.chkKeep1.Enabled = False
+        Me.chkKeep1.Location = New System.Drawing.Point(75, 144)
+        Me.chkKeep1.MaximumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep1.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.chkKeep1.Name = "chkKeep1"
+        Me.chkKeep1.Size = New System.Drawing.Size(20, 20)
+        Me.chkKeep1.TabIndex = 10
+        Me.chkKeep1.UseVisualStyleBackColor = True
+        '
+        'imgDice5
+        '
+        Me.imgDice5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.imgDice5.Enabled = False
+        Me.imgDice5.Image = Global.ValvoRo.My.Resources.Resources.Dice0
+        Me.imgDice5.Location = New System.Drawing.Point(464, 64)
+        Me.imgDice5.Name = "imgDice5"
+        Me.imgDice5.Size = New System.Drawing.Size(70, 70)
+        Me.imgDice5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.imgDice5.TabIndex = 9
+        Me.imgDice5.TabStop = False
+        '
+        'imgDice4
+        '
+        Me.imgDice4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.imgDice4.Enabled = False
+        Me.imgDice4.Image = Global.ValvoRo.My.Resources.Resources.Dice0
+        Me.imgDice4.Location = New System.Drawing.Point(360, 64)
+        Me.imgDice4.Name = "imgDice4"
+        Me.imgDice4.Size = New System.Drawing.Size(70, 70)
+        Me.imgDice4.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.imgDice4.TabIndex = 8
+        Me.imgDice4.TabStop = False
+        '
+        'imgDice3
+        '
+        Me.imgDice3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.imgDice3.Enabled = False
+        Me.imgDice3.Image = Global.ValvoRo.My.Resources.Resources.Dice0
+        Me.imgDice3.Location = New System.Drawing.Point(256, 64)
+        Me.imgDice3.Name = "imgDice3"
+        Me.imgDice3.Size = New System.Drawing.Size(70, 70)
+        Me.imgDice3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.imgDice3.TabIndex = 7
+        Me.imgDice3.TabStop = False
+        '
+        'imgDice2
+        '
+        Me.imgDice2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.imgDice2.Enabled = False
+        Me.imgDice2.Image = Global.ValvoRo.My.Resources.Resources.Dice0
+        Me.imgDice2.Location = New System.Drawing.Point(152, 64)
+        Me.imgDice2.Name = "imgDice2"
+        Me.imgDice2.Size = New System.Drawing.Size(70, 70)
+        Me.imgDice2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.imgDice2.TabIndex = 6
+        Me.imgDice2.TabStop = False
+        '
+        'imgDice1
+        '
+        Me.imgDice1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.imgDice1.Enabled = False
+        Me.imgDice1.Image = Global.ValvoRo.My.Resources.Resources.Dice0
+        Me.imgDice1.Location = New System.Drawing.Point(48, 64)
+        Me.imgDice1.MaximumSize = New System.Drawing.Size(70, 70)
+        Me.imgDice1.MinimumSize = New System.Drawing.Size(70, 70)
+        Me.imgDice1.Name = "imgDice1"
+        Me.imgDice1.Size = New System.Drawing.Size(70, 70)
+        Me.imgDice1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.imgDice1.TabIndex = 5
+        Me.imgDice1.TabStop = False
+        '
+        'Label71
+        '
+        Me.Label71.AutoSize = True
+        Me.Label71.Font = New System.Drawing.Font("Tahoma", 16.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label71.ForeColor = System.Drawing.Color.White
+        Me.Label71.Location = New System.Drawing.Point(176, 24)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(313, 33)
+        Me.Label71.TabIndex = 4
+        Me.Label71.Text = "YATKY - 6 DICE GAME"
+        '
+        'btnKeep
+        '
+        Me.btnKeep.Enabled = False
+        Me.btnKeep.Font = New System.Drawing.Font("Tahoma", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.btnKeep.Location = New System.Drawing.Point(432, 288)
+        Me.btnKeep.Name = "btnKeep"
+        Me.btnKeep.Size = New System.Drawing.Size(160, 32)
+        Me.btnKeep.TabIndex = 3
+        Me.btnKeep.Text = "KEEP ALL"
+        Me.btnKeep.UseVisualStyleBackColor = True
+        '
+        'btnRoll
+        '
+        Me.btnRoll.Enabled = False
+        Me.btnRoll.Font = New System.Drawing.Font("Tahoma", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.btnRoll.Location = New System.Drawing.Point(96, 288)
+        Me.btnRoll.Name = "btnRoll"
+        Me.btnRoll.Size = New System.Drawing.Size(160, 32)
+        Me.btnRoll.TabIndex = 1
+        Me.btnRoll.Text = "ROLL DICE"
+        Me.btnRoll.UseVisualStyleBackColor = True
+        '
+        'DG2Help
+        '
+        Me.DG2Help.HelpNamespace = "..\..\CasinoDG.chm"
+        '
+        'Yatky_6DiceForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1072, 675)
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.Controls.Add(Me.MenuStrip1)
+        DG2Help.SetHelpKeyword(Me, "F1")
+        DG2Help.SetHelpNavigator(Me, System.Windows.Forms.HelpNavigator.TableOfContents)
+        DG2Help.SetHelpString(Me, "CasinoDG.chm")
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.Name = "Yatky_6DiceForm"
+        DG2Help.SetShowHelp(Me, True)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Yatky - 6 Dice Game"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel1.PerformLayout()
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        Me.SplitContainer1.Panel2.PerformLayout()
+        Me.SplitContainer1.ResumeLayout(False)
+        Me.GroupBox8.ResumeLayout(False)
+        Me.GroupBox8.PerformLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        CType(Me.imgDice6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pbYatky, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.imgDice5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.imgDice4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.imgDice3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.imgDice2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.imgDice1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

@@ -1,0 +1,614 @@
+Partial Public Class Yatky_6DiceForm
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' A category counts as open while its label text is empty. These routines only ever enable
+    ''' buttons, so the buttons of scored categories must already be disabled before this runs.
+    ''' </summary>
+    Sub Check3()
+        If lbl3_1.Text = "" Then btn1.Enabled = True
+        If lbl3_2.Text = "" Then btn2.Enabled = True
+        If lbl3_3.Text = "" Then btn3.Enabled = True
+        If lbl3_4.Text = "" Then btn4.Enabled = True
+        If lbl3_5.Text = "" Then btn5.Enabled = True
+        If lbl3_6.Text = "" Then btn6.Enabled = True
+        If lbl3_1pair.Text = "" Then Button1.Enabled = True
+        If lbl3_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl3_3kind.Text = "" Then Button3.Enabled = True
+        If lbl3_4kind.Text = "" Then Button4.Enabled = True
+        If lbl3_house.Text = "" Then Button5.Enabled = True
+        If lbl3_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl3_straight.Text = "" Then Button7.Enabled = True
+        If lbl3_chance.Text = "" Then Button8.Enabled = True
+        If lbl3_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+    Sub Check4()
+        If lbl4_1.Text = "" Then btn1.Enabled = True
+        If lbl4_2.Text = "" Then btn2.Enabled = True
+        If lbl4_3.Text = "" Then btn3.Enabled = True
+        If lbl4_4.Text = "" Then btn4.Enabled = True
+        If lbl4_5.Text = "" Then btn5.Enabled = True
+        If lbl4_6.Text = "" Then btn6.Enabled = True
+        If lbl4_1pair.Text = "" Then Button1.Enabled = True
+        If lbl4_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl4_3kind.Text = "" Then Button3.Enabled = True
+        If lbl4_4kind.Text = "" Then Button4.Enabled = True
+        If lbl4_house.Text = "" Then Button5.Enabled = True
+        If lbl4_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl4_straight.Text = "" Then Button7.Enabled = True
+        If lbl4_chance.Text = "" Then Button8.Enabled = True
+        If lbl4_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+    Sub Check5()
+        If lbl5_1.Text = "" Then btn1.Enabled = True
+        If lbl5_2.Text = "" Then btn2.Enabled = True
+        If lbl5_3.Text = "" Then btn3.Enabled = True
+        If lbl5_4.Text = "" Then btn4.Enabled = True
+        If lbl5_5.Text = "" Then btn5.Enabled = True
+        If lbl5_6.Text = "" Then btn6.Enabled = True
+        If lbl5_1pair.Text = "" Then Button1.Enabled = True
+        If lbl5_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl5_3kind.Text = "" Then Button3.Enabled = True
+        If lbl5_4kind.Text = "" Then Button4.Enabled = True
+        If lbl5_house.Text = "" Then Button5.Enabled = True
+        If lbl5_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl5_straight.Text = "" Then Button7.Enabled = True
+        If lbl5_chance.Text = "" Then Button8.Enabled = True
+        If lbl5_yatky.Text = "" Then Button9.Enabled = True
+    End Sub
+    Sub Check6()
+        If lbl6_1.Text = "" Then btn1.Enabled = True
+        If lbl6_2.Text = "" Then btn2.Enabled = True
+        If lbl6_3.Text = "" Then btn3.Enabled = True
+        If lbl6_4.Text = "" Then btn4.Enabled = True
+        If lbl6_5.Text = "" Then btn5.Enabled = True
+        If lbl6_6.Text = "" Then btn6.Enabled = True
+        If lbl6_1pair.Text = "" Then Button1.Enabled = True
+        If lbl6_2pairs.Text = "" Then Button2.Enabled = True
+        If lbl6_3kind.Text = "" Then Button3.Enabled = True
+        If lbl6_4kind.Text = "" Then Button4.Enabled = True
+        If lbl6_house.Text = "" Then Button5.Enabled = True
+        If lbl6_sstraight.Text = "" Then Button6.Enabled = True
+        If lbl6_straight.Text = "" Then Button7.Enabled = True
+        If lbl6_chance.Text = "" Then Button8.Enabled = True
+        If lbl6_yatky.Text = "" Then Button9.Enabled = True
+
+    End Sub
+
+    Sub CheckForDuplicates()
+        Dim I, J, K As Integer
+        Dim Dice_Number, Dice_Value, Dice_Count As Integer
+        Dice_Count = 0
+
+        ' Each die is compared only with the dice after it, so a value is counted from its first
+        ' position. With DiceRolled "353135", I = 1 finds threes at positions 3 and 5, giving a
+        ' count of 3 for face 3.
+        For I = 1 To DiceCount
+            ' The count restarts for every die. If no value reaches 3, the final pass has no later
+            ' dice and leaves the count at 1, so nothing is scored.
+            Dice_Count = 1
+            ' DiceRolled must hold at least DiceCount digit characters. Mid is 1-based, and each
+            ' character is converted to Integer on assignment.
+            Dice_Value = Mid(DiceRolled, I, 1)
+            For J = I + 1 To DiceCount
+                K = Mid(DiceRolled, J, 1)
+                If K = Dice_Value Then
+                    ' Dice_Number is set only on a match, so when the count reaches 3 it always
+                    ' holds the face of the current die.
+                    Dice_Number = Dice_Value
+                    Dice_Count = Dice_Count + 1
+                End If
+            Next
+            ' The first value from the left to reach three stops the scan. A larger group of a
+            ' later value is then ignored.
+            If Dice_Count >= 3 Then Exit For
+        Next
+        If Dice_Count >= 3 Then
+            ComputeDiceScore(Dice_Number, Dice_Count)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Every player whose label is enabled adds their open categories. If more than one is enabled,
+    ''' the buttons show the union of their open rows.
+    ''' </summary>
+    Sub CheckHand()
+
+        If lblPlayer1.Enabled = True Then
+            Check1()
+
+        End If
+        If lblPlayer2.Enabled = True Then
+            Check2()
+
+        End If
+        If lblPlayer3.Enabled = True Then
+            Check3()
+
+        End If
+        If lblPlayer4.Enabled = True Then
+            Check4()
+
+        End If
+        If lblPlayer5.Enabled = True Then
+            Check5()
+
+        End If
+        If lblPlayer6.Enabled = True Then
+            Check6()
+
+        End If
+    End Sub
+
+    Public Sub chkKeep1_Click(sender As Object, e As EventArgs) Handles chkKeep1.Click
+        Dim DiceValue As Integer
+        ' While ClickFlag is 1 the handler returns before KeepFlag is counted, so a keep is
+        ' counted only when the flag is not 1.
+        If ClickFlag = 1 Then Exit Sub
+        Select Case DiceValue
+            Case 1
+                imgDice1.Image = My.Resources.Dice1
+                Dice1 = 1
+            Case 2
+                imgDice1.Image = My.Resources.Dice2
+                Dice1 = 2
+            Case 3
+                imgDice1.Image = My.Resources.Dice3
+                Dice1 = 3
+            Case 4
+                imgDice1.Image = My.Resources.Dice4
+                Dice1 = 4
+            Case 5
+                imgDice1.Image = My.Resources.Dice5
+                Dice1 = 5
+            Case 6
+                imgDice1.Image = My.Resources.Dice6
+                Dice1 = 6
+        End Select
+        ' KeepFlag rises once per accepted click, whether the box was checked or unchecked, and
+        ' AnalyzeCheckBoxes runs with that new count.
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep2_Click(sender As Object, e As EventArgs) Handles chkKeep2.Click
+        Dim DiceValue As Integer
+        If ClickFlag = 1 Then Exit Sub
+        Select Case DiceValue
+            Case 1
+                imgDice2.Image = My.Resources.Dice1
+                Dice2 = 1
+            Case 2
+                imgDice2.Image = My.Resources.Dice2
+                Dice2 = 2
+            Case 3
+                imgDice2.Image = My.Resources.Dice3
+                Dice2 = 3
+            Case 4
+                imgDice2.Image = My.Resources.Dice4
+                Dice2 = 4
+            Case 5
+                imgDice2.Image = My.Resources.Dice5
+                Dice2 = 5
+            Case 6
+                imgDice2.Image = My.Resources.Dice6
+                Dice2 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep3_Click(sender As Object, e As EventArgs) Handles chkKeep3.Click
+        Dim DiceValue As Integer
+        If ClickFlag = 1 Then Exit Sub
+        Select Case DiceValue
+            Case 1
+                imgDice3.Image = My.Resources.Dice1
+                Dice3 = 1
+            Case 2
+                imgDice3.Image = My.Resources.Dice2
+                Dice3 = 2
+            Case 3
+                imgDice3.Image = My.Resources.Dice3
+                Dice3 = 3
+            Case 4
+                imgDice3.Image = My.Resources.Dice4
+                Dice3 = 4
+            Case 5
+                imgDice3.Image = My.Resources.Dice5
+                Dice3 = 5
+            Case 6
+                imgDice3.Image = My.Resources.Dice6
+                Dice3 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep4_Click(sender As Object, e As EventArgs) Handles chkKeep4.Click
+        Dim DiceValue As Integer
+        If ClickFlag = 1 Then Exit Sub
+        Select Case DiceValue
+            Case 1
+                imgDice4.Image = My.Resources.Dice1
+                Dice4 = 1
+            Case 2
+                imgDice4.Image = My.Resources.Dice2
+                Dice4 = 2
+            Case 3
+                imgDice4.Image = My.Resources.Dice3
+                Dice4 = 3
+            Case 4
+                imgDice4.Image = My.Resources.Dice4
+                Dice4 = 4
+            Case 5
+                imgDice4.Image = My.Resources.Dice5
+                Dice4 = 5
+            Case 6
+                imgDice4.Image = My.Resources.Dice6
+                Dice4 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep5_Click(sender As Object, e As EventArgs) Handles chkKeep5.Click
+        Dim DiceValue As Integer
+        If ClickFlag = 1 Then Exit Sub
+        Select Case DiceValue
+            Case 1
+                imgDice5.Image = My.Resources.Dice1
+                Dice5 = 1
+            Case 2
+                imgDice5.Image = My.Resources.Dice2
+                Dice5 = 2
+            Case 3
+                imgDice5.Image = My.Resources.Dice3
+                Dice5 = 3
+            Case 4
+                imgDice5.Image = My.Resources.Dice4
+                Dice5 = 4
+            Case 5
+                imgDice5.Image = My.Resources.Dice5
+                Dice5 = 5
+            Case 6
+                imgDice5.Image = My.Resources.Dice6
+                Dice5 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub chkKeep6_Click(sender As Object, e As EventArgs) Handles chkKeep6.Click
+        Dim DiceValue As Integer
+        If ClickFlag = 1 Then Exit Sub
+        Select Case DiceValue
+            Case 1
+                imgDice6.Image = My.Resources.Dice1
+                Dice6 = 1
+            Case 2
+                imgDice6.Image = My.Resources.Dice2
+                Dice6 = 2
+            Case 3
+                imgDice6.Image = My.Resources.Dice3
+                Dice6 = 3
+            Case 4
+                imgDice6.Image = My.Resources.Dice4
+                Dice6 = 4
+            Case 5
+                imgDice6.Image = My.Resources.Dice5
+                Dice6 = 5
+            Case 6
+                imgDice6.Image = My.Resources.Dice6
+                Dice6 = 6
+        End Select
+        KeepFlag = KeepFlag + 1
+        AnalyzeCheckBoxes()
+    End Sub
+    Sub ClearPlayerCheckmarks()
+        OneMenu.Checked = False
+        TwoMenu.Checked = False
+        ThreeMenu.Checked = False
+        FourMenu.Checked = False
+        FiveMenu.Checked = False
+        SixMenu.Checked = False
+    End Sub
+    ''' <summary>
+    ''' ResetTurn runs before the table is cleared, and the totals and ranks are reset after it.
+    ''' Every player restarts at rank 1, all tied, with score and W counters at zero.
+    ''' </summary>
+    Sub ClearScores()
+        lblGame.Text = G
+        lblWinner.ForeColor = Color.Green
+        ResetTurn()
+
+
+        ClearTable()
+
+        lblScore1.Text = ""
+        lblW1.Text = ""
+        ' The W labels are emptied but set back to red, so the next value shown there appears in
+        ' red.
+        lblW1.ForeColor = Color.Red
+        lblScore2.Text = ""
+        lblW2.Text = ""
+        lblW2.ForeColor = Color.Red
+        lblScore3.Text = ""
+        lblW3.Text = ""
+        lblW3.ForeColor = Color.Red
+        lblScore4.Text = ""
+        lblW4.Text = ""
+        lblW4.ForeColor = Color.Red
+        lblScore5.Text = ""
+        lblW5.Text = ""
+        lblW5.ForeColor = Color.Red
+        lblScore6.Text = ""
+        lblW6.Text = ""
+        lblW6.ForeColor = Color.Red
+
+        ' S, W and R are the per-player values behind the labels. They must be reset with the
+        ' labels, or the next game would start from the old numbers.
+        S1 = 0
+        W1 = 0
+        R1 = 1
+        lblRank1.Text = R1
+        S2 = 0
+        W2 = 0
+        R2 = 1
+        lblRank2.Text = R2
+        S3 = 0
+        W3 = 0
+        R3 = 1
+        lblRank3.Text = R3
+        S4 = 0
+        W4 = 0
+        R4 = 1
+        lblRank4.Text = R4
+        S5 = 0
+        W5 = 0
+        R5 = 1
+        lblRank5.Text = R5
+        S6 = 0
+        W6 = 0
+        R6 = 1
+        lblRank6.Text = R6
+
+        Y1 = 0
+        Y2 = 0
+        Y3 = 0
+        Y4 = 0
+        Y5 = 0
+        Y6 = 0
+    End Sub
+    ''' <summary>
+    ''' Blank text marks a category as open for the Check routines. Every cell must therefore be
+    ''' cleared, or a leftover value would keep that category locked in the next game.
+    ''' </summary>
+    Sub ClearTable()
+        lbl1_1.Text = ""
+        lbl2_1.Text = ""
+        lbl3_1.Text = ""
+        lbl4_1.Text = ""
+        lbl5_1.Text = ""
+        lbl6_1.Text = ""
+        lbl1_2.Text = ""
+        lbl2_2.Text = ""
+        lbl3_2.Text = ""
+        lbl4_2.Text = ""
+        lbl5_2.Text = ""
+        lbl6_2.Text = ""
+        lbl1_3.Text = ""
+        lbl2_3.Text = ""
+        lbl3_3.Text = ""
+        lbl4_3.Text = ""
+        lbl5_3.Text = ""
+        lbl6_3.Text = ""
+        lbl1_4.Text = ""
+        lbl2_4.Text = ""
+        lbl3_4.Text = ""
+        lbl4_4.Text = ""
+        lbl5_4.Text = ""
+        lbl6_4.Text = ""
+        lbl1_5.Text = ""
+        lbl2_5.Text = ""
+        lbl3_5.Text = ""
+        lbl4_5.Text = ""
+        lbl5_5.Text = ""
+        lbl6_5.Text = ""
+        lbl1_6.Text = ""
+        lbl2_6.Text = ""
+        lbl3_6.Text = ""
+        lbl4_6.Text = ""
+        lbl5_6.Text = ""
+        lbl6_6.Text = ""
+        lbl1_1pair.Text = ""
+        lbl2_1pair.Text = ""
+        lbl3_1pair.Text = ""
+        lbl4_1pair.Text = ""
+        lbl5_1pair.Text = ""
+        lbl6_1pair.Text = ""
+        lbl1_2pairs.Text = ""
+        lbl2_2pairs.Text = ""
+        lbl3_2pairs.Text = ""
+        lbl4_2pairs.Text = ""
+        lbl5_2pairs.Text = ""
+        lbl6_2pairs.Text = ""
+        lbl1_3kind.Text = ""
+        lbl2_3kind.Text = ""
+        lbl3_3kind.Text = ""
+        lbl4_3kind.Text = ""
+        lbl5_3kind.Text = ""
+        lbl6_3kind.Text = ""
+        lbl1_4kind.Text = ""
+        lbl2_4kind.Text = ""
+        lbl3_4kind.Text = ""
+        lbl4_4kind.Text = ""
+        lbl5_4kind.Text = ""
+        lbl6_4kind.Text = ""
+        lbl1_house.Text = ""
+        lbl2_house.Text = ""
+        lbl3_house.Text = ""
+        lbl4_house.Text = ""
+        lbl5_house.Text = ""
+        lbl6_house.Text = ""
+        lbl1_sstraight.Text = ""
+        lbl2_sstraight.Text = ""
+        lbl3_sstraight.Text = ""
+        lbl4_sstraight.Text = ""
+        lbl5_sstraight.Text = ""
+        lbl6_sstraight.Text = ""
+        lbl1_straight.Text = ""
+        lbl2_straight.Text = ""
+        lbl3_straight.Text = ""
+        lbl4_straight.Text = ""
+        lbl5_straight.Text = ""
+        lbl6_straight.Text = ""
+        lbl1_chance.Text = ""
+        lbl2_chance.Text = ""
+        lbl3_chance.Text = ""
+        lbl4_chance.Text = ""
+        lbl5_chance.Text = ""
+        lbl6_chance.Text = ""
+        lbl1_yatky.Text = ""
+        lbl2_yatky.Text = ""
+        lbl3_yatky.Text = ""
+        lbl4_yatky.Text = ""
+        lbl5_yatky.Text = ""
+        lbl6_yatky.Text = ""
+        lbl1_score1.Text = ""
+        lbl2_score1.Text = ""
+        lbl3_score1.Text = ""
+        lbl4_score1.Text = ""
+        lbl5_score1.Text = ""
+        lbl6_score1.Text = ""
+        lbl1_bonus.Text = ""
+        lbl2_bonus.Text = ""
+        lbl3_bonus.Text = ""
+        lbl4_bonus.Text = ""
+        lbl5_bonus.Text = ""
+        lbl6_bonus.Text = ""
+        lbl1_score2.Text = ""
+        lbl2_score2.Text = ""
+        lbl3_score2.Text = ""
+        lbl4_score2.Text = ""
+        lbl5_score2.Text = ""
+        lbl6_score2.Text = ""
+        lbl1_total.Text = ""
+        lbl2_total.Text = ""
+        lbl3_total.Text = ""
+        lbl4_total.Text = ""
+        lbl5_total.Text = ""
+        lbl6_total.Text = ""
+
+        ' Hand counters must return to 0, because EndGame ends the game when a player's counter
+        ' reaches 15.
+        Hand1 = 0
+        Hand2 = 0
+        Hand3 = 0
+        Hand4 = 0
+        Hand5 = 0
+        Hand6 = 0
+
+        Y1 = 0
+        Y2 = 0
+        Y3 = 0
+        Y4 = 0
+        Y5 = 0
+        Y6 = 0
+
+        ' Joker is reset with the table so it cannot carry over into a new game.
+        Joker = 0
+
+    End Sub
+    ''' <summary>
+    ''' DiceScore is count times face. Four fives score 4 * 5 = 20, and three ones score 3. A face
+    ''' outside 1 to 6 leaves DiceScore unchanged but still enables btnKeep.
+    ''' </summary>
+    Sub ComputeDiceScore(dice_number As Integer, dice_count As Integer)
+        Select Case dice_number
+            Case 1
+                DiceScore = dice_count
+                Dice1 = 1
+            Case 2
+                DiceScore = dice_count * 2
+                Dice2 = 2
+            Case 3
+                DiceScore = dice_count * 3
+                Dice3 = 3
+            Case 4
+                DiceScore = dice_count * 4
+                Dice4 = 4
+            Case 5
+                DiceScore = dice_count * 5
+                Dice5 = 5
+            Case 6
+                DiceScore = dice_count * 6
+                Dice6 = 6
+        End Select
+        btnKeep.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' The first pass locks every checked box. The second pass re-enables any box that is disabled
+    ''' but unchecked. Together they leave each box enabled exactly when it is unchecked.
+    ''' </summary>
+    Sub DisableCheckedBoxes()
+        If chkKeep1.Checked = True Then chkKeep1.Enabled = False
+        If chkKeep2.Checked = True Then chkKeep2.Enabled = False
+        If chkKeep3.Checked = True Then chkKeep3.Enabled = False
+        If chkKeep4.Checked = True Then chkKeep4.Enabled = False
+        If chkKeep5.Checked = True Then chkKeep5.Enabled = False
+        If chkKeep6.Checked = True Then chkKeep6.Enabled = False
+        If chkKeep1.Enabled = False Then
+            If chkKeep1.Checked = False Then chkKeep1.Enabled = True
+        End If
+        If chkKeep2.Enabled = False Then
+            If chkKeep2.Checked = False Then chkKeep2.Enabled = True
+        End If
+        If chkKeep3.Enabled = False Then
+            If chkKeep3.Checked = False Then chkKeep3.Enabled = True
+        End If
+        If chkKeep4.Enabled = False Then
+            If chkKeep4.Checked = False Then chkKeep4.Enabled = True
+        End If
+        If chkKeep5.Enabled = False Then
+            If chkKeep5.Checked = False Then chkKeep5.Enabled = True
+        End If
+        If chkKeep6.Enabled = False Then
+            If chkKeep6.Checked = False Then chkKeep6.Enabled = True
+        End If
+    End Sub
+    Public Sub Drop()
+        ' Background mode returns at once. My.Computer.Audio plays one sound at a time, so a new
+        ' drop cuts off any sound already playing. No sound plays unless Sound is exactly 1.
+        If Sound = 1 Then My.Computer.Audio.Play(CType(My.Resources.drop, System.IO.Stream), AudioPlayMode.Background)
+    End Sub
+    Sub EndGame()
+
+        ' Only the last seat in use can end the game. A seat label holds its player number, and
+        ' each test below also needs the next seat's label to be empty, so at most one of these
+        ' six tests can pass. The game ends when that player's Hand count reaches 15, the six
+        ' upper plus nine lower categories.
+        If Label204.Text = "6" And Hand6 = 15 Then
+
+            Winner()
+
+        End If
+        ' The non-short-circuit And evaluates every operand, so all labels and Hand counters are
+        ' read even when an earlier test already fails.
+        If Label227.Text = "5" And Label204.Text = "" And Hand5 = 15 Then
+            Winner()
+        End If
+        If Label228.Text = "4" And Label227.Text = "" And Hand4 = 15 Then
+            Winner()
+        End If
+        If Label229.Text = "3" And Label228.Text = "" And Hand3 = 15 Then
+            Winner()
+        End If
+        If Label230.Text = "2" And Label229.Text = "" And Hand2 = 15 Then
+            Winner()
+        End If
+        If Label231.Text = "1" And Label230.Text = "" And Hand1 = 15 Then
+            Winner()
+        End If
+    End Sub
+End Class
