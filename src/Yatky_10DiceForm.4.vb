@@ -111,4 +111,60 @@ Partial Public Class Yatky_10DiceForm
 
   End Sub
 
+  ''' <summary>
+  ''' Marks which player is current by enabling exactly one player label. The scoring buttons
+  ''' read that enabled label to decide whose column to fill. A count outside 1 to 6 leaves
+  ''' every player disabled and the turn text unchanged.
+  ''' </summary>
+  Public Sub ActivatePlayer(ByVal count As Integer)
+
+    lblPlayer1.Enabled = False
+    lblPlayer2.Enabled = False
+    lblPlayer3.Enabled = False
+    lblPlayer4.Enabled = False
+    lblPlayer5.Enabled = False
+    lblPlayer6.Enabled = False
+
+    Select Case count
+      Case 1
+        lblPlayer1.Enabled = True
+        lblPlayersTurn.Text = lblPlayer1.Text & " - ROLL DICE."
+      Case 2
+        lblPlayer2.Enabled = True
+        lblPlayersTurn.Text = lblPlayer2.Text & " - ROLL DICE."
+      Case 3
+        lblPlayer3.Enabled = True
+        lblPlayersTurn.Text = lblPlayer3.Text & " - ROLL DICE."
+      Case 4
+        lblPlayer4.Enabled = True
+        lblPlayersTurn.Text = lblPlayer4.Text & " - ROLL DICE."
+      Case 5
+        lblPlayer5.Enabled = True
+        lblPlayersTurn.Text = lblPlayer5.Text & " - ROLL DICE."
+      Case 6
+        lblPlayer6.Enabled = True
+        lblPlayersTurn.Text = lblPlayer6.Text & " - ROLL DICE."
+    End Select
+
+  End Sub
+
+  ''' <summary>
+  ''' Each keep box holds black die k and red die k together. Rolling ends only once all five
+  ''' boxes are checked: Roll goes back to 0, the roll button is disabled and CheckHand runs for
+  ''' the box choice.
+  ''' </summary>
+  Private Sub AnalyzeCheckBoxes()
+    If chkKeep1.Checked = True And chkKeep2.Checked = True And chkKeep3.Checked = True Then
+      If chkKeep4.Checked = True And chkKeep5.Checked = True Then
+        ClickFlag = 1
+        KeepFlag = 1
+        Roll = 0
+        btnRoll.Enabled = False
+        lblPlayersTurn.Text = "Enter your points."
+        lblWinner.Text = "Click button (1-6) or (1-9)."
+        CheckHand()
+      End If
+    End If
+  End Sub
+
 End Class

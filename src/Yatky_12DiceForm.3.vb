@@ -69,6 +69,53 @@ Partial Public Class Yatky_12DiceForm
         NewGame()
     End Sub
 
+    ''' <summary>
+    ''' Starts the next game: the game number goes up by one, the sheet is cleared and the first
+    ''' player rolls.
+    ''' </summary>
+    Sub NewGame()
+        G = G + 1
+        lblGame.Text = G
+        ' The menus stay enabled during the first game and are locked from the second game on.
+        If G > 1 Then
+            ThousandMenu.Enabled = False
+            HundredMenu.Enabled = False
+            OneMenu.Enabled = False
+            TwoMenu.Enabled = False
+            ThreeMenu.Enabled = False
+            FourMenu.Enabled = False
+            FiveMenu.Enabled = False
+            SixMenu.Enabled = False
+        End If
+        ClearScores()
+        CurrentTurn = 1
+        ' The new game starts outside the final round with no player marked out.
+        LastTurn = 0
+        Tie = 0
+        Out1 = 0
+        Out2 = 0
+        Out3 = 0
+        Out4 = 0
+        Out5 = 0
+        Out6 = 0
+        ' The running sums that TotalScore adds to are reset only here, so every player starts
+        ' at 0.
+        Score11 = 0
+        Score12 = 0
+        Score21 = 0
+        Score22 = 0
+        Score31 = 0
+        Score32 = 0
+        Score41 = 0
+        Score42 = 0
+        Score51 = 0
+        Score52 = 0
+        Score61 = 0
+        Score62 = 0
+        ActivatePlayer(1)
+        ResetTurn()
+    End Sub
+
     Private Sub ResetMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetMenu.Click     'reset game
         With Dialog1
             .Text = "Reset game?"                                           'message box is called
@@ -296,6 +343,26 @@ Partial Public Class Yatky_12DiceForm
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' KEEP ALL: keeps every die. Setting Checked from code raises no Click, so AnalyzeCheckBoxes
+    ''' is called here once all six boxes are checked. The dice and Joker are left as they are.
+    ''' </summary>
+    Sub Keep()
+        chkKeep1.Checked = True
+        chkKeep2.Checked = True
+        chkKeep3.Checked = True
+        chkKeep4.Checked = True
+        chkKeep5.Checked = True
+        chkKeep6.Checked = True
+        chkKeep1.Enabled = False
+        chkKeep2.Enabled = False
+        chkKeep3.Enabled = False
+        chkKeep4.Enabled = False
+        chkKeep5.Enabled = False
+        chkKeep6.Enabled = False
+        AnalyzeCheckBoxes()
     End Sub
 
     Public Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click       'scoring 1's
@@ -779,6 +846,44 @@ Partial Public Class Yatky_12DiceForm
         End If
         Return count
     End Function
+    'score n of a kind
+    Function Kind(ByVal n As Integer) As Integer
+        'check for n matching pairs of one face
+        Dim count As Integer
+        Dim face As Integer
+        Dim SumPairs1 As Integer
+        Dim SumPairs2 As Integer
+        ' For each face, counts the positions k from 1 to 6 where die k and die k+6 both show it.
+        ' Once n or more pairs show the same face, the score is the total of all twelve dice;
+        ' otherwise it is 0. Nothing is changed, so calling it twice gives the same value.
+        For face = 1 To 6
+            count = 0
+            If Dice1 = face And Dice7 = face Then
+                count = count + 1
+            End If
+            If Dice2 = face And Dice8 = face Then
+                count = count + 1
+            End If
+            If Dice3 = face And Dice9 = face Then
+                count = count + 1
+            End If
+            If Dice4 = face And Dice10 = face Then
+                count = count + 1
+            End If
+            If Dice5 = face And Dice11 = face Then
+                count = count + 1
+            End If
+            If Dice6 = face And Dice12 = face Then
+                count = count + 1
+            End If
+            If count >= n Then
+                SumPairs1 = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6       'add up all white dice
+                SumPairs2 = Dice7 + Dice8 + Dice9 + Dice10 + Dice11 + Dice12    'add up all red dice
+                Return SumPairs1 + SumPairs2
+            End If
+        Next face
+        Return 0
+    End Function
     'score two pairs
     Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'check for instance of pair
@@ -934,6 +1039,35 @@ Partial Public Class Yatky_12DiceForm
             ResetTurn()
             IncrementPlayer()           'move to next player
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Ends a scoring choice by disabling every category button, so the same roll cannot be scored
+    ''' twice, and clears the white dice values.
+    ''' </summary>
+    Sub ButtonsOff()
+        Button1.Enabled = False
+        btn1.Enabled = False
+        Button2.Enabled = False
+        btn2.Enabled = False
+        Button3.Enabled = False
+        btn3.Enabled = False
+        Button4.Enabled = False
+        btn4.Enabled = False
+        Button5.Enabled = False
+        btn5.Enabled = False
+        Button6.Enabled = False
+        btn6.Enabled = False
+        Button7.Enabled = False
+        Button8.Enabled = False
+        Button9.Enabled = False
+        ' Only the white dice values are cleared here; Dice7 to Dice12 keep their last values.
+        Dice1 = 0
+        Dice2 = 0
+        Dice3 = 0
+        Dice4 = 0
+        Dice5 = 0
+        Dice6 = 0
     End Sub
 
 #End Region

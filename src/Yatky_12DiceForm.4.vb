@@ -2,6 +2,18 @@ Partial Public Class Yatky_12DiceForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Settles cash between the players in play after a game.
+    ''' </summary>
+    Sub Cash()
+        ' Picks the settlement by the highest visible player label, so it assumes players are
+        ' shown from 1 upward without gaps. With only player 1 visible no settlement runs.
+        If lblPlayer6.Visible = True Then Cash6()
+        If lblPlayer6.Visible = False And lblPlayer5.Visible = True Then Cash5()
+        If lblPlayer5.Visible = False And lblPlayer4.Visible = True Then Cash4()
+        If lblPlayer4.Visible = False And lblPlayer3.Visible = True Then Cash3()
+        If lblPlayer3.Visible = False And lblPlayer2.Visible = True Then Cash2()
+    End Sub
+    ''' <summary>
     ''' Settles a two-player round. The amount is always S1 - S2, whichever player won. Either
     ''' branch moves C1 by +temp and C2 by -temp, so the two balances keep the same total.
     ''' </summary>

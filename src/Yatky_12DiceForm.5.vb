@@ -578,4 +578,341 @@ Partial Public Class Yatky_12DiceForm
 
 #End Region
 
+#Region "ComputeDiceScore, EndGame, Hand & turns"
+    ''' <summary>
+    ''' Scores a set of equal dice as count times face value. For example, four 5s give 20. Any face
+    ''' outside 1 to 6 leaves DiceScore unchanged, but btnKeep is still enabled.
+    ''' </summary>
+    Sub ComputeDiceScore(ByVal dice_number As Integer, ByVal dice_count As Integer)
+        Select Case dice_number
+            Case 1
+                DiceScore = dice_count
+                Dice1 = 1
+            Case 2
+                DiceScore = dice_count * 2
+                Dice2 = 2
+            Case 3
+                DiceScore = dice_count * 3
+                Dice3 = 3
+            Case 4
+                DiceScore = dice_count * 4
+                Dice4 = 4
+            Case 5
+                DiceScore = dice_count * 5
+                Dice5 = 5
+            Case 6
+                DiceScore = dice_count * 6
+                Dice6 = 6
+        End Select
+        btnKeep.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' The game ends when the last seat has used all 15 rows. The seat is the highest-numbered one
+    ''' whose count label is filled while the next label up is empty.
+    ''' </summary>
+    Sub EndGame()
+        If Label204.Text = "6" And Hand6 = 15 Then
+            Winner()
+        End If
+        If Label227.Text = "5" And Label204.Text = "" And Hand5 = 15 Then
+            Winner()
+        End If
+        If Label228.Text = "4" And Label227.Text = "" And Hand4 = 15 Then
+            Winner()
+        End If
+        If Label229.Text = "3" And Label228.Text = "" And Hand3 = 15 Then
+            Winner()
+        End If
+        If Label230.Text = "2" And Label229.Text = "" And Hand2 = 15 Then
+            Winner()
+        End If
+        If Label231.Text = "1" And Label230.Text = "" And Hand1 = 15 Then
+            Winner()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the high-score slots by rank: Hand1 and Hname1 take the player ranked 1, Hand2 and
+    ''' Hname2 the player ranked 2, and so on.
+    ''' </summary>
+    Public Sub Hand()
+        ' Tie counts the players ranked 1. More than one means the game is shown as tied.
+        Tie = 0
+        If R1 = 1 Then Tie = Tie + 1
+        If R2 = 1 Then Tie = Tie + 1
+        If R3 = 1 Then Tie = Tie + 1
+        If R4 = 1 Then Tie = Tie + 1
+        If R5 = 1 Then Tie = Tie + 1
+        If R6 = 1 Then Tie = Tie + 1
+        If Tie > 1 Then
+            lblWinner.ForeColor = Color.Red
+            lblWinner.Text = "Tied Game."
+        End If
+
+        If R1 = 1 Then
+            Hand1 = S1
+            Hname1 = lblPlayer1.Text
+        End If
+        If R2 = 1 Then
+            Hand1 = S2
+            Hname1 = lblPlayer2.Text
+        End If
+        If R3 = 1 Then
+            Hand1 = S3
+            Hname1 = lblPlayer3.Text
+        End If
+        If R4 = 1 Then
+            Hand1 = S4
+            Hname1 = lblPlayer4.Text
+        End If
+        If R5 = 1 Then
+            Hand1 = S5
+            Hname1 = lblPlayer5.Text
+        End If
+        If R6 = 1 Then
+            Hand1 = S6
+            Hname1 = lblPlayer6.Text
+        End If
+
+        ' If two players share a rank, the later player in the order 1 to 6 overwrites the earlier
+        ' one in that slot.
+        If R1 = 2 Then
+            Hand2 = S1
+            Hname2 = lblPlayer1.Text
+        End If
+        If R2 = 2 Then
+            Hand2 = S2
+            Hname2 = lblPlayer2.Text
+        End If
+        If R3 = 2 Then
+            Hand2 = S3
+            Hname2 = lblPlayer3.Text
+        End If
+        If R4 = 2 Then
+            Hand2 = S4
+            Hname2 = lblPlayer4.Text
+        End If
+        If R5 = 2 Then
+            Hand2 = S5
+            Hname2 = lblPlayer5.Text
+        End If
+        If R6 = 2 Then
+            Hand2 = S6
+            Hname2 = lblPlayer6.Text
+        End If
+
+        If R1 = 3 Then
+            Hand3 = S1
+            Hname3 = lblPlayer1.Text
+        End If
+        If R2 = 3 Then
+            Hand3 = S2
+            Hname3 = lblPlayer2.Text
+        End If
+        If R3 = 3 Then
+            Hand3 = S3
+            Hname3 = lblPlayer3.Text
+        End If
+        If R4 = 3 Then
+            Hand3 = S4
+            Hname3 = lblPlayer4.Text
+        End If
+        If R5 = 3 Then
+            Hand3 = S5
+            Hname3 = lblPlayer5.Text
+        End If
+        If R6 = 3 Then
+            Hand3 = S6
+            Hname3 = lblPlayer6.Text
+        End If
+
+        If R1 = 4 Then
+            Hand4 = S1
+            Hname4 = lblPlayer1.Text
+        End If
+        If R2 = 4 Then
+            Hand4 = S2
+            Hname4 = lblPlayer2.Text
+        End If
+        If R3 = 4 Then
+            Hand4 = S3
+            Hname4 = lblPlayer3.Text
+        End If
+        If R4 = 4 Then
+            Hand4 = S4
+            Hname4 = lblPlayer4.Text
+        End If
+        If R5 = 4 Then
+            Hand4 = S5
+            Hname4 = lblPlayer5.Text
+        End If
+        If R6 = 4 Then
+            Hand4 = S6
+            Hname4 = lblPlayer6.Text
+        End If
+
+        If R1 = 5 Then
+            Hand5 = S1
+            Hname5 = lblPlayer1.Text
+        End If
+        If R2 = 5 Then
+            Hand5 = S2
+            Hname5 = lblPlayer2.Text
+        End If
+        If R3 = 5 Then
+            Hand5 = S3
+            Hname5 = lblPlayer3.Text
+        End If
+        If R4 = 5 Then
+            Hand5 = S4
+            Hname5 = lblPlayer4.Text
+        End If
+        If R5 = 5 Then
+            Hand5 = S5
+            Hname5 = lblPlayer5.Text
+        End If
+        If R6 = 5 Then
+            Hand5 = S6
+            Hname5 = lblPlayer6.Text
+        End If
+
+        If R1 = 6 Then
+            Hand6 = S1
+            Hname6 = lblPlayer1.Text
+        End If
+        If R2 = 6 Then
+            Hand6 = S2
+            Hname6 = lblPlayer2.Text
+        End If
+        If R3 = 6 Then
+            Hand6 = S3
+            Hname6 = lblPlayer3.Text
+        End If
+        If R4 = 6 Then
+            Hand6 = S4
+            Hname6 = lblPlayer4.Text
+        End If
+        If R5 = 6 Then
+            Hand6 = S5
+            Hname6 = lblPlayer5.Text
+        End If
+        If R6 = 6 Then
+            Hand6 = S6
+            Hname6 = lblPlayer6.Text
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Passes the turn to the next seat. PlayerNumber marks the last seat in the rotation.
+    ''' </summary>
+    Public Sub IncrementPlayer()
+        If CurrentTurn = PlayerNumber Then
+            CurrentTurn = 1
+        Else
+            CurrentTurn = CurrentTurn + 1
+        End If
+
+        Select Case CurrentTurn
+            Case 1
+                ActivatePlayer(1)
+            Case 2
+                ActivatePlayer(2)
+            Case 3
+                ActivatePlayer(3)
+            Case 4
+                ActivatePlayer(4)
+            Case 5
+                ActivatePlayer(5)
+            Case 6
+                ActivatePlayer(6)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Passes the turn as IncrementPlayer does, but skips the players whose Out flag is 1.
+    ''' </summary>
+    Public Sub IncrementPlayerTie()
+        If CurrentTurn = PlayerNumber Then
+            CurrentTurn = 1
+        Else
+            CurrentTurn = CurrentTurn + 1
+        End If
+
+        ' The checks run in ascending order, so a run of out players is passed in one sweep.
+        If CurrentTurn = 1 And Out1 = 1 Then CurrentTurn = 2
+        If CurrentTurn = 2 And Out2 = 1 Then CurrentTurn = 3
+        If CurrentTurn = 3 And Out3 = 1 Then CurrentTurn = 4
+        If CurrentTurn = 4 And Out4 = 1 Then CurrentTurn = 5
+        If CurrentTurn = 5 And Out5 = 1 Then CurrentTurn = 6
+        ' When seat 6 is out, the turn wraps to the lowest seat from 1 to 5 whose Out flag is 0.
+        If CurrentTurn = 6 And Out6 = 1 Then
+            If Out1 = 0 Then CurrentTurn = 1
+            If Out1 = 1 Then CurrentTurn = 2
+            If Out1 = 1 And Out2 = 1 Then CurrentTurn = 3
+            If Out1 = 1 And Out2 = 1 And Out3 = 1 Then CurrentTurn = 4
+            If Out1 = 1 And Out2 = 1 And Out3 = 1 And Out4 = 1 Then CurrentTurn = 5
+        End If
+
+        Select Case CurrentTurn
+            Case 1
+                ActivatePlayer(1)
+            Case 2
+                ActivatePlayer(2)
+            Case 3
+                ActivatePlayer(3)
+            Case 4
+                ActivatePlayer(4)
+            Case 5
+                ActivatePlayer(5)
+            Case 6
+                ActivatePlayer(6)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' ClickFlag stays 1 while the keep boxes are reset. The keep handlers exit at once while it is
+    ''' 1, so these changes are not counted in KeepFlag.
+    ''' </summary>
+    Private Sub InitImages()
+        ClickFlag = 1
+        DiceMatched = 0
+        DiceRolled = ""
+        DiceCount = 0
+        imgDice1.Image = My.Resources.Dice0
+        imgDice2.Image = My.Resources.Dice0
+        imgDice3.Image = My.Resources.Dice0
+        imgDice4.Image = My.Resources.Dice0
+        imgDice5.Image = My.Resources.Dice0
+        imgDice6.Image = My.Resources.Dice0
+        imgDice1Red.Image = My.Resources.Dice0red
+        imgDice2Red.Image = My.Resources.Dice0red
+        imgDice3Red.Image = My.Resources.Dice0red
+        imgDice4Red.Image = My.Resources.Dice0red
+        imgDice5Red.Image = My.Resources.Dice0red
+        imgDice6Red.Image = My.Resources.Dice0red
+        chkKeep1.Checked = False
+        chkKeep2.Checked = False
+        chkKeep3.Checked = False
+        chkKeep4.Checked = False
+        chkKeep5.Checked = False
+        chkKeep6.Checked = False
+        chkKeep1.Enabled = True
+        chkKeep2.Enabled = True
+        chkKeep3.Enabled = True
+        chkKeep4.Enabled = True
+        chkKeep5.Enabled = True
+        chkKeep6.Enabled = True
+        ' AnalyzeCheckBoxes enables the white dice for the discard; they are disabled again here.
+        imgDice1.Enabled = False
+        imgDice2.Enabled = False
+        imgDice3.Enabled = False
+        imgDice4.Enabled = False
+        imgDice5.Enabled = False
+        imgDice6.Enabled = False
+        ' This must be restored to 0, or every later keep click is ignored.
+        ClickFlag = 0
+    End Sub
+#End Region
+
 End Class

@@ -772,4 +772,66 @@ Partial Public Class Yatky_5DiceForm
         ClickFlag = 0
     End Sub
 
+    ''' <summary>
+    ''' KEEP ALL: every die is kept as it lies and its box is locked. Setting Checked from code
+    ''' raises no Click, so AnalyzeCheckBoxes is called here to end the rolling. The dice and Joker
+    ''' are left as they are, because the scoring buttons still read them.
+    ''' </summary>
+    Public Sub Keep()
+        chkKeep1.Checked = True
+        chkKeep1.Enabled = False
+        chkKeep2.Checked = True
+        chkKeep2.Enabled = False
+        chkKeep3.Checked = True
+        chkKeep3.Enabled = False
+        chkKeep4.Checked = True
+        chkKeep4.Enabled = False
+        chkKeep5.Checked = True
+        chkKeep5.Enabled = False
+        AnalyzeCheckBoxes()
+    End Sub
+
+    Public Sub NewGame()
+        G = G + 1
+        ' The menus stay enabled during the first game and are disabled from the second game on.
+        If G > 1 Then
+            ThousandMenu.Enabled = False
+            HundredMenu.Enabled = False
+            OneMenu.Enabled = False
+            TwoMenu.Enabled = False
+            ThreeMenu.Enabled = False
+            FourMenu.Enabled = False
+            FiveMenu.Enabled = False
+            SixMenu.Enabled = False
+        End If
+        ' ClearScores also shows the new game number in lblGame.
+        ClearScores()
+        CurrentTurn = 1
+        ' These fields are zeroed so the new game starts outside the final round with no player
+        ' marked out.
+        LastTurn = 0
+        Tie = 0
+        Out1 = 0
+        Out2 = 0
+        Out3 = 0
+        Out4 = 0
+        Out5 = 0
+        Out6 = 0
+        ' TotalScore adds to these running sums, so every player starts the new game at 0.
+        Score11 = 0
+        Score12 = 0
+        Score21 = 0
+        Score22 = 0
+        Score31 = 0
+        Score32 = 0
+        Score41 = 0
+        Score42 = 0
+        Score51 = 0
+        Score52 = 0
+        Score61 = 0
+        Score62 = 0
+        ActivatePlayer(1)
+        ResetTurn()
+    End Sub
+
 End Class
