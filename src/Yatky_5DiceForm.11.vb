@@ -583,6 +583,34 @@ Partial Public Class Yatky_5DiceForm
     End Sub
 
     ''' <summary>
+    ''' Every change to a player's score text ranks all players again, so R1..R6 and the rank labels
+    ''' are current when Winner, Hand and Cash read them.
+    ''' </summary>
+    Public Sub lblScore1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore1.TextChanged
+        Me.Rank()
+    End Sub
+
+    Public Sub lblScore2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore2.TextChanged
+        Me.Rank()
+    End Sub
+
+    Public Sub lblScore3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore3.TextChanged
+        Me.Rank()
+    End Sub
+
+    Public Sub lblScore4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore4.TextChanged
+        Me.Rank()
+    End Sub
+
+    Public Sub lblScore5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore5.TextChanged
+        Me.Rank()
+    End Sub
+
+    Public Sub lblScore6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore6.TextChanged
+        Me.Rank()
+    End Sub
+
+    ''' <summary>
     ''' Shows the single first-placed player, settles cash, ends the game and runs the Fill method
     ''' for the player count.
     ''' </summary>

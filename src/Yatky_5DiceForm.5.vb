@@ -190,6 +190,8 @@ Partial Public Class Yatky_5DiceForm
         lblCash5.Text = C5
         C6 = 1000
         lblCash6.Text = C6
+        ' C is stored by SaveGame, so Go checks this stake again when the game is loaded.
+        C = 1000
     End Sub
 
 End Class

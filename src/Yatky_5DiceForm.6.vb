@@ -20,6 +20,7 @@ Partial Public Class Yatky_5DiceForm
         lblCash5.Text = C5
         C6 = 100
         lblCash6.Text = C6
+        C = 100
     End Sub
 
     Private Sub ContentsMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsMenu.Click
