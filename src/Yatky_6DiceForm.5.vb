@@ -43,6 +43,7 @@ Partial Public Class Yatky_6DiceForm
         Me.lblCash5.Text = CStr(C5)
         C6 = 1000
         Me.lblCash6.Text = CStr(C6)
+        C = 1000
     End Sub
 
     ''' <summary>
@@ -63,6 +64,7 @@ Partial Public Class Yatky_6DiceForm
         Me.lblCash5.Text = CStr(C5)
         C6 = 100
         Me.lblCash6.Text = CStr(C6)
+        C = 100
     End Sub
 
     '8: SOUND ON MENU OPTION CLICKED

@@ -582,6 +582,64 @@ Partial Public Class Yatky_6DiceForm
         ' drop cuts off any sound already playing. No sound plays unless Sound is exactly 1.
         If Sound = 1 Then My.Computer.Audio.Play(CType(My.Resources.drop, System.IO.Stream), AudioPlayMode.Background)
     End Sub
+
+    ''' <summary>
+    ''' After a full keep with unequal dice, a click on a die discards it: its value becomes 0, so
+    ''' it counts in no category, and its picture goes back to Dice0.
+    ''' </summary>
+    Public Sub imgDice1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice1.Click
+        Dice1 = 0
+        imgDice1.Image = My.Resources.Dice0
+        Discard()
+    End Sub
+
+    Public Sub imgDice2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice2.Click
+        Dice2 = 0
+        imgDice2.Image = My.Resources.Dice0
+        Discard()
+    End Sub
+
+    Public Sub imgDice3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice3.Click
+        Dice3 = 0
+        imgDice3.Image = My.Resources.Dice0
+        Discard()
+    End Sub
+
+    Public Sub imgDice4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice4.Click
+        Dice4 = 0
+        imgDice4.Image = My.Resources.Dice0
+        Discard()
+    End Sub
+
+    Public Sub imgDice5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice5.Click
+        Dice5 = 0
+        imgDice5.Image = My.Resources.Dice0
+        Discard()
+    End Sub
+
+    Public Sub imgDice6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice6.Click
+        Dice6 = 0
+        imgDice6.Image = My.Resources.Dice0
+        Discard()
+    End Sub
+
+    ''' <summary>
+    ''' Plays the drop sound, disables the dice pictures so only one die is discarded, and goes on
+    ''' to scoring as the all-equal branch of AnalyzeCheckBoxes does.
+    ''' </summary>
+    Sub Discard()
+        Drop()
+        imgDice1.Enabled = False
+        imgDice2.Enabled = False
+        imgDice3.Enabled = False
+        imgDice4.Enabled = False
+        imgDice5.Enabled = False
+        imgDice6.Enabled = False
+        lblPlayersTurn.Text = "Enter your points."
+        lblWinner.Text = "Click button (1-6) or (1-9)."
+        CheckHand()
+    End Sub
+
     Sub EndGame()
 
         ' Only the last seat in use can end the game. A seat label holds its player number, and

@@ -267,6 +267,34 @@ Partial Public Class Yatky_6DiceForm
         lblRank6.Text = R6
     End Sub
 
+    ''' <summary>
+    ''' Every change to a score label ranks the players again, so R1 to R6 are current when
+    ''' Winner, Hand and Cash read them.
+    ''' </summary>
+    Public Sub lblScore1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore1.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore2.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore3.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore4.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore5.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore6.TextChanged
+        Rank()
+    End Sub
+
 
     ''' <summary>
     ''' Puts the form back to the starting state: six seats, 1000 cash each, empty names and scores.
