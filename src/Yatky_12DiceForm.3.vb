@@ -365,6 +365,455 @@ Partial Public Class Yatky_12DiceForm
         AnalyzeCheckBoxes()
     End Sub
 
+    Private Sub btnKeep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKeep.Click
+        Keep()
+    End Sub
+
+    ''' <summary>
+    ''' Rolls the pairs whose keep box is unchecked, white and red together, and counts the rolls of
+    ''' the turn; the fifth roll keeps all.
+    ''' </summary>
+    Private Sub btnRoll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRoll.Click
+        ThousandMenu.Enabled = False
+        HundredMenu.Enabled = False
+        OneMenu.Enabled = False
+        TwoMenu.Enabled = False
+        ThreeMenu.Enabled = False
+        FourMenu.Enabled = False
+        FiveMenu.Enabled = False
+        SixMenu.Enabled = False
+
+        Roll += 1
+        DiceRolled = ""
+        DiceRolledRed = ""
+        DiceCount = 0
+        DisableCheckedBoxes()
+        btnKeep.Enabled = False
+        btnRoll.Enabled = False
+
+        'WHITE DICE
+        For i As Integer = 1 To 6
+            Select Case i
+                Case 1
+                    Dim diceresult As Integer
+                    If chkKeep1.Checked = False Then
+                        diceresult = RollDice()
+                        Select Case diceresult
+                            Case 1
+                                imgDice1.Image = My.Resources.Dice1
+                                DiceRolled &= "1"
+                                Dice1 = 1
+                            Case 2
+                                imgDice1.Image = My.Resources.Dice2
+                                DiceRolled &= "2"
+                                Dice1 = 2
+                            Case 3
+                                imgDice1.Image = My.Resources.Dice3
+                                DiceRolled &= "3"
+                                Dice1 = 3
+                            Case 4
+                                imgDice1.Image = My.Resources.Dice4
+                                DiceRolled &= "4"
+                                Dice1 = 4
+                            Case 5
+                                imgDice1.Image = My.Resources.Dice5
+                                DiceRolled &= "5"
+                                Dice1 = 5
+                            Case 6
+                                imgDice1.Image = My.Resources.Dice6
+                                DiceRolled &= "6"
+                                Dice1 = 6
+                        End Select
+                        imgDice1.Refresh()
+                    End If
+                Case 2
+                    Dim diceresult As Integer
+                    If chkKeep2.Checked = False Then
+                        diceresult = RollDice()
+                        Select Case diceresult
+                            Case 1
+                                imgDice2.Image = My.Resources.Dice1
+                                DiceRolled &= "1"
+                                Dice2 = 1
+                            Case 2
+                                imgDice2.Image = My.Resources.Dice2
+                                DiceRolled &= "2"
+                                Dice2 = 2
+                            Case 3
+                                imgDice2.Image = My.Resources.Dice3
+                                DiceRolled &= "3"
+                                Dice2 = 3
+                            Case 4
+                                imgDice2.Image = My.Resources.Dice4
+                                DiceRolled &= "4"
+                                Dice2 = 4
+                            Case 5
+                                imgDice2.Image = My.Resources.Dice5
+                                DiceRolled &= "5"
+                                Dice2 = 5
+                            Case 6
+                                imgDice2.Image = My.Resources.Dice6
+                                DiceRolled &= "6"
+                                Dice2 = 6
+                        End Select
+                        imgDice2.Refresh()
+                    End If
+                Case 3
+                    Dim diceresult As Integer
+                    If chkKeep3.Checked = False Then
+                        diceresult = RollDice()
+                        Select Case diceresult
+                            Case 1
+                                imgDice3.Image = My.Resources.Dice1
+                                DiceRolled &= "1"
+                                Dice3 = 1
+                            Case 2
+                                imgDice3.Image = My.Resources.Dice2
+                                DiceRolled &= "2"
+                                Dice3 = 2
+                            Case 3
+                                imgDice3.Image = My.Resources.Dice3
+                                DiceRolled &= "3"
+                                Dice3 = 3
+                            Case 4
+                                imgDice3.Image = My.Resources.Dice4
+                                DiceRolled &= "4"
+                                Dice3 = 4
+                            Case 5
+                                imgDice3.Image = My.Resources.Dice5
+                                DiceRolled &= "5"
+                                Dice3 = 5
+                            Case 6
+                                imgDice3.Image = My.Resources.Dice6
+                                DiceRolled &= "6"
+                                Dice3 = 6
+                        End Select
+                        imgDice3.Refresh()
+                    End If
+                Case 4
+                    Dim diceresult As Integer
+                    If chkKeep4.Checked = False Then
+                        diceresult = RollDice()
+                        Select Case diceresult
+                            Case 1
+                                imgDice4.Image = My.Resources.Dice1
+                                DiceRolled &= "1"
+                                Dice4 = 1
+                            Case 2
+                                imgDice4.Image = My.Resources.Dice2
+                                DiceRolled &= "2"
+                                Dice4 = 2
+                            Case 3
+                                imgDice4.Image = My.Resources.Dice3
+                                DiceRolled &= "3"
+                                Dice4 = 3
+                            Case 4
+                                imgDice4.Image = My.Resources.Dice4
+                                DiceRolled &= "4"
+                                Dice4 = 4
+                            Case 5
+                                imgDice4.Image = My.Resources.Dice5
+                                DiceRolled &= "5"
+                                Dice4 = 5
+                            Case 6
+                                imgDice4.Image = My.Resources.Dice6
+                                DiceRolled &= "6"
+                                Dice4 = 6
+                        End Select
+                        imgDice4.Refresh()
+                    End If
+                Case 5
+                    Dim diceresult As Integer
+                    If chkKeep5.Checked = False Then
+                        diceresult = RollDice()
+                        Select Case diceresult
+                            Case 1
+                                imgDice5.Image = My.Resources.Dice1
+                                DiceRolled &= "1"
+                                Dice5 = 1
+                            Case 2
+                                imgDice5.Image = My.Resources.Dice2
+                                DiceRolled &= "2"
+                                Dice5 = 2
+                            Case 3
+                                imgDice5.Image = My.Resources.Dice3
+                                DiceRolled &= "3"
+                                Dice5 = 3
+                            Case 4
+                                imgDice5.Image = My.Resources.Dice4
+                                DiceRolled &= "4"
+                                Dice5 = 4
+                            Case 5
+                                imgDice5.Image = My.Resources.Dice5
+                                DiceRolled &= "5"
+                                Dice5 = 5
+                            Case 6
+                                imgDice5.Image = My.Resources.Dice6
+                                DiceRolled &= "6"
+                                Dice5 = 6
+                        End Select
+                        imgDice5.Refresh()
+                    End If
+                Case 6
+                    Dim diceresult As Integer
+                    If chkKeep6.Checked = False Then
+                        diceresult = RollDice()
+                        Select Case diceresult
+                            Case 1
+                                imgDice6.Image = My.Resources.Dice1
+                                DiceRolled &= "1"
+                                Dice6 = 1
+                            Case 2
+                                imgDice6.Image = My.Resources.Dice2
+                                DiceRolled &= "2"
+                                Dice6 = 2
+                            Case 3
+                                imgDice6.Image = My.Resources.Dice3
+                                DiceRolled &= "3"
+                                Dice6 = 3
+                            Case 4
+                                imgDice6.Image = My.Resources.Dice4
+                                DiceRolled &= "4"
+                                Dice6 = 4
+                            Case 5
+                                imgDice6.Image = My.Resources.Dice5
+                                DiceRolled &= "5"
+                                Dice6 = 5
+                            Case 6
+                                imgDice6.Image = My.Resources.Dice6
+                                DiceRolled &= "6"
+                                Dice6 = 6
+                        End Select
+                        imgDice6.Refresh()
+                    End If
+            End Select
+        Next
+
+        'RED DICE
+        For i As Integer = 1 To 6
+            Select Case i
+                Case 1
+                    Dim diceresult As Integer
+                    ' Keep box n holds white die n and red die n together; red die n is stored in
+                    ' Dice(n+6), so red die 1 lands in Dice7.
+                    If chkKeep1.Checked = False Then
+                        diceresult = RollDiceRed()
+                        Select Case diceresult
+                            Case 1
+                                imgDice1Red.Image = My.Resources.Dice1red
+                                DiceRolledRed &= "1"
+                                Dice7 = 1
+                            Case 2
+                                imgDice1Red.Image = My.Resources.Dice2red
+                                DiceRolledRed &= "2"
+                                Dice7 = 2
+                            Case 3
+                                imgDice1Red.Image = My.Resources.Dice3red
+                                DiceRolledRed &= "3"
+                                Dice7 = 3
+                            Case 4
+                                imgDice1Red.Image = My.Resources.Dice4red
+                                DiceRolledRed &= "4"
+                                Dice7 = 4
+                            Case 5
+                                imgDice1Red.Image = My.Resources.Dice5red
+                                DiceRolledRed &= "5"
+                                Dice7 = 5
+                            Case 6
+                                imgDice1Red.Image = My.Resources.Dice6red
+                                DiceRolledRed &= "6"
+                                Dice7 = 6
+                        End Select
+                        imgDice1Red.Refresh()
+                    End If
+                Case 2
+                    Dim diceresult As Integer
+                    If chkKeep2.Checked = False Then
+                        diceresult = RollDiceRed()
+                        Select Case diceresult
+                            Case 1
+                                imgDice2Red.Image = My.Resources.Dice1red
+                                DiceRolledRed &= "1"
+                                Dice8 = 1
+                            Case 2
+                                imgDice2Red.Image = My.Resources.Dice2red
+                                DiceRolledRed &= "2"
+                                Dice8 = 2
+                            Case 3
+                                imgDice2Red.Image = My.Resources.Dice3red
+                                DiceRolledRed &= "3"
+                                Dice8 = 3
+                            Case 4
+                                imgDice2Red.Image = My.Resources.Dice4red
+                                DiceRolledRed &= "4"
+                                Dice8 = 4
+                            Case 5
+                                imgDice2Red.Image = My.Resources.Dice5red
+                                DiceRolledRed &= "5"
+                                Dice8 = 5
+                            Case 6
+                                imgDice2Red.Image = My.Resources.Dice6red
+                                DiceRolledRed &= "6"
+                                Dice8 = 6
+                        End Select
+                        imgDice2Red.Refresh()
+                    End If
+                Case 3
+                    Dim diceresult As Integer
+                    If chkKeep3.Checked = False Then
+                        diceresult = RollDiceRed()
+                        Select Case diceresult
+                            Case 1
+                                imgDice3Red.Image = My.Resources.Dice1red
+                                DiceRolledRed &= "1"
+                                Dice9 = 1
+                            Case 2
+                                imgDice3Red.Image = My.Resources.Dice2red
+                                DiceRolledRed &= "2"
+                                Dice9 = 2
+                            Case 3
+                                imgDice3Red.Image = My.Resources.Dice3red
+                                DiceRolledRed &= "3"
+                                Dice9 = 3
+                            Case 4
+                                imgDice3Red.Image = My.Resources.Dice4red
+                                DiceRolledRed &= "4"
+                                Dice9 = 4
+                            Case 5
+                                imgDice3Red.Image = My.Resources.Dice5red
+                                DiceRolledRed &= "5"
+                                Dice9 = 5
+                            Case 6
+                                imgDice3Red.Image = My.Resources.Dice6red
+                                DiceRolledRed &= "6"
+                                Dice9 = 6
+                        End Select
+                        imgDice3Red.Refresh()
+                    End If
+                Case 4
+                    Dim diceresult As Integer
+                    If chkKeep4.Checked = False Then
+                        diceresult = RollDiceRed()
+                        Select Case diceresult
+                            Case 1
+                                imgDice4Red.Image = My.Resources.Dice1red
+                                DiceRolledRed &= "1"
+                                Dice10 = 1
+                            Case 2
+                                imgDice4Red.Image = My.Resources.Dice2red
+                                DiceRolledRed &= "2"
+                                Dice10 = 2
+                            Case 3
+                                imgDice4Red.Image = My.Resources.Dice3red
+                                DiceRolledRed &= "3"
+                                Dice10 = 3
+                            Case 4
+                                imgDice4Red.Image = My.Resources.Dice4red
+                                DiceRolledRed &= "4"
+                                Dice10 = 4
+                            Case 5
+                                imgDice4Red.Image = My.Resources.Dice5red
+                                DiceRolledRed &= "5"
+                                Dice10 = 5
+                            Case 6
+                                imgDice4Red.Image = My.Resources.Dice6red
+                                DiceRolledRed &= "6"
+                                Dice10 = 6
+                        End Select
+                        imgDice4Red.Refresh()
+                    End If
+                Case 5
+                    Dim diceresult As Integer
+                    If chkKeep5.Checked = False Then
+                        diceresult = RollDiceRed()
+                        Select Case diceresult
+                            Case 1
+                                imgDice5Red.Image = My.Resources.Dice1red
+                                DiceRolledRed &= "1"
+                                Dice11 = 1
+                            Case 2
+                                imgDice5Red.Image = My.Resources.Dice2red
+                                DiceRolledRed &= "2"
+                                Dice11 = 2
+                            Case 3
+                                imgDice5Red.Image = My.Resources.Dice3red
+                                DiceRolledRed &= "3"
+                                Dice11 = 3
+                            Case 4
+                                imgDice5Red.Image = My.Resources.Dice4red
+                                DiceRolledRed &= "4"
+                                Dice11 = 4
+                            Case 5
+                                imgDice5Red.Image = My.Resources.Dice5red
+                                DiceRolledRed &= "5"
+                                Dice11 = 5
+                            Case 6
+                                imgDice5Red.Image = My.Resources.Dice6red
+                                DiceRolledRed &= "6"
+                                Dice11 = 6
+                        End Select
+                        imgDice5Red.Refresh()
+                    End If
+                Case 6
+                    Dim diceresult As Integer
+                    If chkKeep6.Checked = False Then
+                        diceresult = RollDiceRed()
+                        Select Case diceresult
+                            Case 1
+                                imgDice6Red.Image = My.Resources.Dice1red
+                                DiceRolledRed &= "1"
+                                Dice12 = 1
+                            Case 2
+                                imgDice6Red.Image = My.Resources.Dice2red
+                                DiceRolledRed &= "2"
+                                Dice12 = 2
+                            Case 3
+                                imgDice6Red.Image = My.Resources.Dice3red
+                                DiceRolledRed &= "3"
+                                Dice12 = 3
+                            Case 4
+                                imgDice6Red.Image = My.Resources.Dice4red
+                                DiceRolledRed &= "4"
+                                Dice12 = 4
+                            Case 5
+                                imgDice6Red.Image = My.Resources.Dice5red
+                                DiceRolledRed &= "5"
+                                Dice12 = 5
+                            Case 6
+                                imgDice6Red.Image = My.Resources.Dice6red
+                                DiceRolledRed &= "6"
+                                Dice12 = 6
+                        End Select
+                        imgDice6Red.Refresh()
+                    End If
+            End Select
+        Next
+
+        'SOUND FILE
+        If Sound = 1 Then My.Computer.Audio.Play(My.Resources.dice, AudioPlayMode.Background)
+
+        btnRoll.Enabled = True
+        btnKeep.Enabled = True
+
+        'GET NUMBER OF DICE
+        DiceCount = Len(DiceRolled)
+
+        Yatky()
+
+        'UPDATE ROUND COUNT AND SHUT DOWN AFTER 5th ROLL
+        If Roll = 1 Then lblWinner.Text = "First round."
+        If Roll = 2 Then lblWinner.Text = "Second round."
+        If Roll = 3 Then lblWinner.Text = "Third round."
+        If Roll = 4 Then lblWinner.Text = "Fourth round."
+        If Roll = 5 Then
+            Roll = 0
+            btnRoll.Enabled = False
+            Keep()
+        End If
+
+        KeepFlag = 0
+    End Sub
+
     Public Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click       'scoring 1's
         Dim Count As Integer
         Count = 0
@@ -1038,6 +1487,101 @@ Partial Public Class Yatky_12DiceForm
         If LastTurn = 0 Then
             ResetTurn()
             IncrementPlayer()           'move to next player
+        End If
+    End Sub
+    'score 3 of a kind
+    Public Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Kind(3)
+        LSS = Kind(3)
+        If lblPlayer1.Enabled = True Then lbl1_sstraight.Text = LSS
+        If lblPlayer2.Enabled = True Then lbl2_sstraight.Text = LSS
+        If lblPlayer3.Enabled = True Then lbl3_sstraight.Text = LSS
+        If lblPlayer4.Enabled = True Then lbl4_sstraight.Text = LSS
+        If lblPlayer5.Enabled = True Then lbl5_sstraight.Text = LSS
+        If lblPlayer6.Enabled = True Then lbl6_sstraight.Text = LSS
+        Joker = 0
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+    'score 4 of a kind
+    Public Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Kind(4)
+        LS = Kind(4)
+        If lblPlayer1.Enabled = True Then lbl1_straight.Text = LS
+        If lblPlayer2.Enabled = True Then lbl2_straight.Text = LS
+        If lblPlayer3.Enabled = True Then lbl3_straight.Text = LS
+        If lblPlayer4.Enabled = True Then lbl4_straight.Text = LS
+        If lblPlayer5.Enabled = True Then lbl5_straight.Text = LS
+        If lblPlayer6.Enabled = True Then lbl6_straight.Text = LS
+        Joker = 0
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+    'score chance
+    Public Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        ' Chance is the sum of all twelve dice; a discarded pair reads 0.
+        Dim a As Integer = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6
+        Dim b As Integer = Dice7 + Dice8 + Dice9 + Dice10 + Dice11 + Dice12
+        DiceScore = a + b
+        If lblPlayer1.Enabled = True Then lbl1_chance.Text = DiceScore
+        If lblPlayer2.Enabled = True Then lbl2_chance.Text = DiceScore
+        If lblPlayer3.Enabled = True Then lbl3_chance.Text = DiceScore
+        If lblPlayer4.Enabled = True Then lbl4_chance.Text = DiceScore
+        If lblPlayer5.Enabled = True Then lbl5_chance.Text = DiceScore
+        If lblPlayer6.Enabled = True Then lbl6_chance.Text = DiceScore
+        LCH = DiceScore
+        DiceScore = 0
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
+        End If
+    End Sub
+    'score YATKY
+    Public Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        ' Yatky sets Joker 1 for five alike in both colours and Joker 2 for six alike.
+        If Joker = 1 Then
+            LY = 100
+        ElseIf Joker = 2 Then
+            LY = 200
+        Else
+            LY = 0
+        End If
+        If lblPlayer1.Enabled = True Then
+            Y1 = LY
+            lbl1_yatky.Text = LY
+        ElseIf lblPlayer2.Enabled = True Then
+            Y2 = LY
+            lbl2_yatky.Text = LY
+        ElseIf lblPlayer3.Enabled = True Then
+            Y3 = LY
+            lbl3_yatky.Text = LY
+        ElseIf lblPlayer4.Enabled = True Then
+            Y4 = LY
+            lbl4_yatky.Text = LY
+        ElseIf lblPlayer5.Enabled = True Then
+            Y5 = LY
+            lbl5_yatky.Text = LY
+        ElseIf lblPlayer6.Enabled = True Then
+            Y6 = LY
+            lbl6_yatky.Text = LY
+        End If
+        ButtonsOff()
+        TotalScore()
+        If LastTurn = 0 Then
+            ResetTurn()
+            IncrementPlayer()
         End If
     End Sub
 

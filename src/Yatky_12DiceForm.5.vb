@@ -364,6 +364,132 @@ Partial Public Class Yatky_12DiceForm
         KeepFlag = KeepFlag + 1
         AnalyzeCheckBoxes()
     End Sub
+
+    ''' <summary>
+    ''' Locks the boxes already kept before a roll and frees every unchecked one, so each box is
+    ''' enabled exactly when it is unchecked.
+    ''' </summary>
+    Sub DisableCheckedBoxes()
+        If chkKeep1.Checked = True Then chkKeep1.Enabled = False
+        If chkKeep2.Checked = True Then chkKeep2.Enabled = False
+        If chkKeep3.Checked = True Then chkKeep3.Enabled = False
+        If chkKeep4.Checked = True Then chkKeep4.Enabled = False
+        If chkKeep5.Checked = True Then chkKeep5.Enabled = False
+        If chkKeep6.Checked = True Then chkKeep6.Enabled = False
+        If chkKeep1.Enabled = False Then
+            If chkKeep1.Checked = False Then chkKeep1.Enabled = True
+        End If
+        If chkKeep2.Enabled = False Then
+            If chkKeep2.Checked = False Then chkKeep2.Enabled = True
+        End If
+        If chkKeep3.Enabled = False Then
+            If chkKeep3.Checked = False Then chkKeep3.Enabled = True
+        End If
+        If chkKeep4.Enabled = False Then
+            If chkKeep4.Checked = False Then chkKeep4.Enabled = True
+        End If
+        If chkKeep5.Enabled = False Then
+            If chkKeep5.Checked = False Then chkKeep5.Enabled = True
+        End If
+        If chkKeep6.Enabled = False Then
+            If chkKeep6.Checked = False Then chkKeep6.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' After a full keep, a click on white die k discards the pair k and k+6: neither die counts any
+    ''' more, both pictures go back to blank and scoring starts.
+    ''' </summary>
+    Public Sub imgDice1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice1.Click
+        Dice1 = 0
+        Dice7 = 0
+        imgDice1.Image = My.Resources.Dice0
+        imgDice1Red.Image = My.Resources.Dice0red
+        imgDice1.Enabled = False
+        imgDice2.Enabled = False
+        imgDice3.Enabled = False
+        imgDice4.Enabled = False
+        imgDice5.Enabled = False
+        imgDice6.Enabled = False
+        lblPlayersTurn.Text = "Enter your points."
+        lblWinner.Text = "Click button (1-6) or (1-9)."
+        CheckHand()
+    End Sub
+    Public Sub imgDice2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice2.Click
+        Dice2 = 0
+        Dice8 = 0
+        imgDice2.Image = My.Resources.Dice0
+        imgDice2Red.Image = My.Resources.Dice0red
+        imgDice1.Enabled = False
+        imgDice2.Enabled = False
+        imgDice3.Enabled = False
+        imgDice4.Enabled = False
+        imgDice5.Enabled = False
+        imgDice6.Enabled = False
+        lblPlayersTurn.Text = "Enter your points."
+        lblWinner.Text = "Click button (1-6) or (1-9)."
+        CheckHand()
+    End Sub
+    Public Sub imgDice3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice3.Click
+        Dice3 = 0
+        Dice9 = 0
+        imgDice3.Image = My.Resources.Dice0
+        imgDice3Red.Image = My.Resources.Dice0red
+        imgDice1.Enabled = False
+        imgDice2.Enabled = False
+        imgDice3.Enabled = False
+        imgDice4.Enabled = False
+        imgDice5.Enabled = False
+        imgDice6.Enabled = False
+        lblPlayersTurn.Text = "Enter your points."
+        lblWinner.Text = "Click button (1-6) or (1-9)."
+        CheckHand()
+    End Sub
+    Public Sub imgDice4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice4.Click
+        Dice4 = 0
+        Dice10 = 0
+        imgDice4.Image = My.Resources.Dice0
+        imgDice4Red.Image = My.Resources.Dice0red
+        imgDice1.Enabled = False
+        imgDice2.Enabled = False
+        imgDice3.Enabled = False
+        imgDice4.Enabled = False
+        imgDice5.Enabled = False
+        imgDice6.Enabled = False
+        lblPlayersTurn.Text = "Enter your points."
+        lblWinner.Text = "Click button (1-6) or (1-9)."
+        CheckHand()
+    End Sub
+    Public Sub imgDice5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice5.Click
+        Dice5 = 0
+        Dice11 = 0
+        imgDice5.Image = My.Resources.Dice0
+        imgDice5Red.Image = My.Resources.Dice0red
+        imgDice1.Enabled = False
+        imgDice2.Enabled = False
+        imgDice3.Enabled = False
+        imgDice4.Enabled = False
+        imgDice5.Enabled = False
+        imgDice6.Enabled = False
+        lblPlayersTurn.Text = "Enter your points."
+        lblWinner.Text = "Click button (1-6) or (1-9)."
+        CheckHand()
+    End Sub
+    Public Sub imgDice6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice6.Click
+        Dice6 = 0
+        Dice12 = 0
+        imgDice6.Image = My.Resources.Dice0
+        imgDice6Red.Image = My.Resources.Dice0red
+        imgDice1.Enabled = False
+        imgDice2.Enabled = False
+        imgDice3.Enabled = False
+        imgDice4.Enabled = False
+        imgDice5.Enabled = False
+        imgDice6.Enabled = False
+        lblPlayersTurn.Text = "Enter your points."
+        lblWinner.Text = "Click button (1-6) or (1-9)."
+        CheckHand()
+    End Sub
 #End Region
 
 #Region "ClearScores & ClearTable"

@@ -248,6 +248,30 @@ Partial Public Class Yatky_12DiceForm
         lblRank6.Text = R6
     End Sub
 
+    Public Sub lblScore1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore1.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore2.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore3.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore4.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore5.TextChanged
+        Rank()
+    End Sub
+
+    Public Sub lblScore6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblScore6.TextChanged
+        Rank()
+    End Sub
+
     ''' <summary>
     ''' Puts the form back to a fresh six-player game: cash, names, scores and high-score hands are
     ''' all reset. The resulting state is then saved.
@@ -336,6 +360,7 @@ Partial Public Class Yatky_12DiceForm
         chkKeep3.Enabled = False
         chkKeep4.Enabled = False
         chkKeep5.Enabled = False
+        chkKeep6.Enabled = False
         KeepFlag = 1
         lblWinner.Text = "First round."
         ' The pbYatky image is hidden at the start of each round.
