@@ -83,6 +83,7 @@ Partial Class Yatky_10DiceForm
         C4 = 1000 : lblCash4.Text = C4
         C5 = 1000 : lblCash5.Text = C5
         C6 = 1000 : lblCash6.Text = C6
+        C = 1000
     End Sub
 
     Private Sub HundredMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HundredMenu.Click
@@ -94,6 +95,7 @@ Partial Class Yatky_10DiceForm
         C4 = 100 : lblCash4.Text = C4
         C5 = 100 : lblCash5.Text = C5
         C6 = 100 : lblCash6.Text = C6
+        C = 100
     End Sub
 
     Private Sub ContentsMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsMenu.Click

@@ -231,8 +231,7 @@ Partial Public Class Yatky_12DiceForm
     Private Sub ThousandMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThousandMenu.Click
         ThousandMenu.Checked = True
         HundredMenu.Checked = False
-        ' Overwrites the balance of all six players, including seats not in play, with 1000. C
-        ' itself is not changed here.
+        ' Overwrites the balance of all six players, including seats not in play, with 1000.
         C1 = 1000
         lblCash1.Text = C1
         C2 = 1000
@@ -245,13 +244,13 @@ Partial Public Class Yatky_12DiceForm
         lblCash5.Text = C5
         C6 = 1000
         lblCash6.Text = C6
+        C = 1000
     End Sub
 
     Private Sub HundredMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HundredMenu.Click
         ThousandMenu.Checked = False
         HundredMenu.Checked = True
-        ' Overwrites the balance of all six players with 100, discarding current balances. C
-        ' itself is not changed here.
+        ' Overwrites the balance of all six players with 100, discarding current balances.
         C1 = 100
         lblCash1.Text = C1
         C2 = 100
@@ -264,6 +263,7 @@ Partial Public Class Yatky_12DiceForm
         lblCash5.Text = C5
         C6 = 100
         lblCash6.Text = C6
+        C = 100
     End Sub
 
     Private Sub ContentsMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsMenu.Click

@@ -163,11 +163,22 @@ Public Class Yatky10Tests
     Public Sub HighScoreResetClearsTheTenDiceTableOnly()
         MySettings.Default.Y10N1 = "Ann"
         MySettings.Default.Y5N1 = "Cy"
+        MyProject.Forms.Dialog1 = Nothing ' Shown is raised only at a dialog's first showing.
         Dim ok As EventHandler = Sub() MyProject.Forms.Dialog1.OK_Button.PerformClick()
         AddHandler MyProject.Forms.Dialog1.Shown, ok
         Raise(f, "btnReset_Click")
         RemoveHandler MyProject.Forms.Dialog1.Shown, ok
         Assert.Equal({"", "Cy"}, {MySettings.Default.Y10N1, MySettings.Default.Y5N1})
+    End Sub
+
+    <Fact>
+    Public Sub CashStakeIsSavedAndCheckedAgainWhenTheGameIsOpened()
+        Raise(f, "HundredMenu_Click")
+        Raise(f, "SaveMenu_Click")
+        MyProject.Forms.Yatky_10DiceForm = Nothing
+        Raise(MyProject.Forms.Main_Form, "Button5_Click")
+        f = MyProject.Forms.Yatky_10DiceForm
+        Assert.True(f.HundredMenu.Checked And Not f.ThousandMenu.Checked)
     End Sub
 
 End Class

@@ -166,11 +166,22 @@ Public Class Yatky12Tests
     Public Sub HighScoreResetClearsTheTwelveDiceTableOnly()
         MySettings.Default.Y12N1 = "Ann"
         MySettings.Default.Y5N1 = "Cy"
+        MyProject.Forms.Dialog1 = Nothing ' Shown is raised only at a dialog's first showing.
         Dim ok As EventHandler = Sub() MyProject.Forms.Dialog1.OK_Button.PerformClick()
         AddHandler MyProject.Forms.Dialog1.Shown, ok
         Raise(f, "btnReset_Click")
         RemoveHandler MyProject.Forms.Dialog1.Shown, ok
         Assert.Equal({"", "Cy"}, {MySettings.Default.Y12N1, MySettings.Default.Y5N1})
+    End Sub
+
+    <Fact>
+    Public Sub CashStakeIsSavedAndCheckedAgainWhenTheGameIsOpened()
+        Raise(f, "HundredMenu_Click")
+        Raise(f, "SaveMenu_Click")
+        MyProject.Forms.Yatky_12DiceForm = Nothing
+        Raise(MyProject.Forms.Main_Form, "Button6_Click")
+        f = MyProject.Forms.Yatky_12DiceForm
+        Assert.True(f.HundredMenu.Checked And Not f.ThousandMenu.Checked)
     End Sub
 
 End Class
