@@ -38,7 +38,7 @@ Partial Public Class Dice10k_5DiceForm
     Friend WithEvents txtName1 As System.Windows.Forms.TextBox
 
     'Instance variables
-    Dim C1 As Decimal = My.Settings.D5Cash1
+    Dim C1 As Decimal = If(My.Settings.D5Cash1 = "", 0, CDec(My.Settings.D5Cash1))
     ''' <summary>
     ''' Like C1 above, C2 to C6 are Decimal and each is read from its own D5Cash setting. C below is
     ''' Integer, so it cannot hold a fractional amount.

@@ -200,6 +200,8 @@ Partial Public Class Dice10k_6DiceForm
 
         End If
 
+        C = 1000
+
     End Sub
 
     Private Sub HundredMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HundredMenu.Click
@@ -228,6 +230,8 @@ Partial Public Class Dice10k_6DiceForm
             lblCash6.Text = C6
 
         End If
+
+        C = 100
 
     End Sub
 

@@ -128,7 +128,7 @@ Partial Public Class Dice10k_6DiceForm
     ''' so before InitializeComponent. The controls do not exist yet, so these values cannot be
     ''' pushed to labels here.
     ''' </summary>
-    Private C1 As Decimal = My.Settings.D6Cash1
+    Private C1 As Decimal = If(My.Settings.D6Cash1 = "", 0, CDec(My.Settings.D6Cash1))
     Private C2 As Decimal = My.Settings.D6Cash2
     Private C3 As Decimal = My.Settings.D6Cash3
     Private C4 As Decimal = My.Settings.D6Cash4
