@@ -12,9 +12,16 @@ Public Module Handlers
             Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {Nothing, EventArgs.Empty})
     End Sub
 
-    ''' <summary>Returns every user setting to its default, as a first start would find them.</summary>
+    ''' <summary>Removes the saved user settings, as a first start would find them.</summary>
     Public Sub FreshSettings()
-        ValvoRo.My.MySettings.Default.Reset()
+        ' Mono keeps the test run's user.config in LocalApplicationData\<company>\ValvoRo.Tests_<hash>.
+        Dim data = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        For Each company In If(IO.Directory.Exists(data), IO.Directory.GetDirectories(data), New String() {})
+            For Each folder In IO.Directory.GetDirectories(company, "ValvoRo.Tests*")
+                IO.Directory.Delete(folder, True)
+            Next
+        Next
+        ValvoRo.My.MySettings.Default.Reload()
     End Sub
 
 End Module

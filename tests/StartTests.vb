@@ -26,6 +26,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub SavingOneGameKeepsTheOtherGamesSavedValues()
+        FreshSettings()
+        Dim forms = ValvoRo.My.MyProject.Forms
+        Raise(forms.Dice10k_5DiceForm, "SaveMenu_Click")
+        ValvoRo.My.MySettings.Default.Reload()
+        Assert.Equal("1000", ValvoRo.My.MySettings.Default.D6Cash2)
+        forms.Dice10k_5DiceForm.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub DialogReturnsTheButtonClicked()
         Dim d As New Dialog1()
         AddHandler d.Shown, Sub() d.OK_Button.PerformClick()
