@@ -502,9 +502,11 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text <> "" Then
                 ' Assigning lblScore1.Text raises lblScore1_TextChanged when the text changes, and
-                ' that handler finishes before the next line runs. So the LastTurn and "Game
+                ' that handler finishes before the next line runs; a turn that banks 0 leaves the
+                ' text as it is, so the handler is run first. So the LastTurn and "Game
                 ' ends." checks below already see this new score.
                 S1 = S1 + TS
+                If lblScore1.Text = CStr(S1) Then lblScore1_TextChanged(lblScore1, EventArgs.Empty)
                 lblScore1.Text = S1
                 ' A one-player game that has reached its final turn has no one to pass to.
                 If PlayerNumber = 1 And LastTurn = 1 Then Exit Sub
@@ -528,6 +530,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text <> "" Then
                 S2 = S2 + TS
+                If lblScore2.Text = CStr(S2) Then lblScore2_TextChanged(lblScore2, EventArgs.Empty)
                 lblScore2.Text = S2
                 If PlayerNumber = 2 And LastTurn = 1 Then Exit Sub
                 If lblPlayersTurn.Text = "Game ends." Then Exit Sub
@@ -550,6 +553,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text <> "" Then
                 S3 = S3 + TS
+                If lblScore3.Text = CStr(S3) Then lblScore3_TextChanged(lblScore3, EventArgs.Empty)
                 lblScore3.Text = S3
                 If PlayerNumber = 3 And LastTurn = 1 Then Exit Sub
                 If lblPlayersTurn.Text = "Game ends." Then Exit Sub
@@ -571,6 +575,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text <> "" Then
                 S4 = S4 + TS
+                If lblScore4.Text = CStr(S4) Then lblScore4_TextChanged(lblScore4, EventArgs.Empty)
                 lblScore4.Text = S4
                 If PlayerNumber = 4 And LastTurn = 1 Then Exit Sub
                 If lblPlayersTurn.Text = "Game ends." Then Exit Sub
@@ -593,6 +598,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text <> "" Then
                 S5 = S5 + TS
+                If lblScore5.Text = CStr(S5) Then lblScore5_TextChanged(lblScore5, EventArgs.Empty)
                 lblScore5.Text = S5
                 If PlayerNumber = 5 And LastTurn = 1 Then Exit Sub
                 If lblPlayersTurn.Text = "Game ends." Then Exit Sub
@@ -612,6 +618,7 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text <> "" Then
                 S6 = S6 + TS
+                If lblScore6.Text = CStr(S6) Then lblScore6_TextChanged(lblScore6, EventArgs.Empty)
                 lblScore6.Text = S6
                 ' Reaching 10000 starts the final round.
                 If S6 >= 10000 Then LastTurn = 1

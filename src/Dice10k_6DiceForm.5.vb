@@ -187,6 +187,12 @@ Partial Public Class Dice10k_6DiceForm
         Me.imgDice4.Image = My.Resources.Dice0
         Me.imgDice5.Image = My.Resources.Dice0
         Me.imgDice6.Image = My.Resources.Dice0
+        Me.Dice1 = 0
+        Me.Dice2 = 0
+        Me.Dice3 = 0
+        Me.Dice4 = 0
+        Me.Dice5 = 0
+        Me.Dice6 = 0
         ' All six boxes end unchecked and enabled, so the next roll starts with every die free.
         Me.chkKeep1.Checked = False
         Me.chkKeep2.Checked = False
@@ -226,7 +232,10 @@ Partial Public Class Dice10k_6DiceForm
             Me.S1 = Me.S1 + Me.TS
             ' Setting Text raises lblScore1.TextChanged during this assignment, so the LastTurn
             ' and "Game ends." checks below already see what that handler did. If TS is 0 the text
-            ' stays the same and the handler does not run.
+            ' stays the same, so the handler is run first.
+            If Me.lblScore1.Text = CStr(Me.S1) Then
+                Me.lblScore1_TextChanged(Me.lblScore1, EventArgs.Empty)
+            End If
             Me.lblScore1.Text = CStr(Me.S1)
             ' When player 1 holds the last seat in the final round, the turn is not passed,
             ' because the score handler has already settled the game.
@@ -258,6 +267,9 @@ Partial Public Class Dice10k_6DiceForm
         End If
         If Not Me.lblTotalScore.Text = "" Then
             Me.S2 = Me.S2 + Me.TS
+            If Me.lblScore2.Text = CStr(Me.S2) Then
+                Me.lblScore2_TextChanged(Me.lblScore2, EventArgs.Empty)
+            End If
             Me.lblScore2.Text = CStr(Me.S2)
             If Me.PlayerNumber = 2 And Me.LastTurn = 1 Then
                 Return
@@ -281,6 +293,9 @@ Partial Public Class Dice10k_6DiceForm
         End If
         If Not Me.lblTotalScore.Text = "" Then
             Me.S3 = Me.S3 + Me.TS
+            If Me.lblScore3.Text = CStr(Me.S3) Then
+                Me.lblScore3_TextChanged(Me.lblScore3, EventArgs.Empty)
+            End If
             Me.lblScore3.Text = CStr(Me.S3)
             If Me.PlayerNumber = 3 And Me.LastTurn = 1 Then
                 Return
@@ -304,6 +319,9 @@ Partial Public Class Dice10k_6DiceForm
         End If
         If Not Me.lblTotalScore.Text = "" Then
             Me.S4 = Me.S4 + Me.TS
+            If Me.lblScore4.Text = CStr(Me.S4) Then
+                Me.lblScore4_TextChanged(Me.lblScore4, EventArgs.Empty)
+            End If
             Me.lblScore4.Text = CStr(Me.S4)
             If Me.PlayerNumber = 4 And Me.LastTurn = 1 Then
                 Return
@@ -327,6 +345,9 @@ Partial Public Class Dice10k_6DiceForm
         End If
         If Not Me.lblTotalScore.Text = "" Then
             Me.S5 = Me.S5 + Me.TS
+            If Me.lblScore5.Text = CStr(Me.S5) Then
+                Me.lblScore5_TextChanged(Me.lblScore5, EventArgs.Empty)
+            End If
             Me.lblScore5.Text = CStr(Me.S5)
             If Me.PlayerNumber = 5 And Me.LastTurn = 1 Then
                 Return
@@ -353,6 +374,9 @@ Partial Public Class Dice10k_6DiceForm
         End If
         If Not Me.lblTotalScore.Text = "" Then
             Me.S6 = Me.S6 + Me.TS
+            If Me.lblScore6.Text = CStr(Me.S6) Then
+                Me.lblScore6_TextChanged(Me.lblScore6, EventArgs.Empty)
+            End If
             Me.lblScore6.Text = CStr(Me.S6)
             ' LastTurn is set here as well as in lblScore6_TextChanged, so the test below sees it
             ' even when the score text did not change.

@@ -154,6 +154,10 @@ Public Class Dice10kTests
             Roll("11111")
             Raise(f, "btnKeep_Click")
         Loop Until CInt(Txt("lblTotalScore")(0)) >= 10000
+        ' All dice were kept, so they show blank: ticking one scores nothing.
+        Dim total = Txt("lblTotalScore")
+        KeepBox(1)
+        Assert.Equal(total, Txt("lblTotalScore"))
         Raise(f, "btnPass_Click")
         Assert.Equal({"Ann is the leader.", "Bob - ROLL DICE."}, Txt("lblWinner", "lblPlayersTurn"))
         Roll("33326")
@@ -162,6 +166,35 @@ Public Class Dice10kTests
         Assert.Equal({"Ann is the winner!", "Game ends.", "300"}, Txt("lblWinner", "lblPlayersTurn", "lblScore2"))
         Assert.Equal({ann, bob}, Txt("lblCash1", "lblCash2"))
         Assert.False(Ctl("btnRoll").Enabled)
+    End Sub
+
+    ''' <summary>
+    ''' Both bank 300, then Ann passes 10000 and Bob's last turn scores nothing, so his score text
+    ''' stays "300": the game still ends with Ann the winner and the cash settled.
+    ''' </summary>
+    <Theory>
+    <InlineData("Dice10k_5DiceForm", "2200", "-200")>
+    <InlineData("Dice10k_6DiceForm", "2600", "-600")>
+    Public Sub LastPlayerScoringNothingInTheFinalRoundStillEndsTheGame(ByVal name As String, ByVal ann As String, ByVal bob As String)
+        Start(name)
+        For Each player In {"Ann", "Bob"}
+            Roll("33326")
+            Raise(f, "btnKeep_Click")
+            Raise(f, "btnPass_Click")
+        Next
+        Do
+            Roll("11111")
+            Raise(f, "btnKeep_Click")
+        Loop Until CInt(Txt("lblTotalScore")(0)) >= 10000
+        Raise(f, "btnPass_Click")
+        For tries = 1 To 1000
+            f.ResetTurn()
+            Raise(f, "btnRoll_Click")
+            If Txt("lblPlayersTurn")(0) = "No score - click PASS." Then Exit For
+        Next
+        ClosingModal(Sub() Raise(f, "btnPass_Click"))
+        Assert.Equal({"Ann is the winner!", "Game ends.", "300"}, Txt("lblWinner", "lblPlayersTurn", "lblScore2"))
+        Assert.Equal({ann, bob}, Txt("lblCash1", "lblCash2"))
     End Sub
 
     <Theory>
