@@ -411,6 +411,7 @@ Partial Public Class Yatky_12DiceForm
         imgDice4.Enabled = False
         imgDice5.Enabled = False
         imgDice6.Enabled = False
+        btnKeep.Enabled = False
         lblPlayersTurn.Text = "Enter your points."
         lblWinner.Text = "Click button (1-6) or (1-9)."
         CheckHand()
@@ -426,6 +427,7 @@ Partial Public Class Yatky_12DiceForm
         imgDice4.Enabled = False
         imgDice5.Enabled = False
         imgDice6.Enabled = False
+        btnKeep.Enabled = False
         lblPlayersTurn.Text = "Enter your points."
         lblWinner.Text = "Click button (1-6) or (1-9)."
         CheckHand()
@@ -441,6 +443,7 @@ Partial Public Class Yatky_12DiceForm
         imgDice4.Enabled = False
         imgDice5.Enabled = False
         imgDice6.Enabled = False
+        btnKeep.Enabled = False
         lblPlayersTurn.Text = "Enter your points."
         lblWinner.Text = "Click button (1-6) or (1-9)."
         CheckHand()
@@ -456,6 +459,7 @@ Partial Public Class Yatky_12DiceForm
         imgDice4.Enabled = False
         imgDice5.Enabled = False
         imgDice6.Enabled = False
+        btnKeep.Enabled = False
         lblPlayersTurn.Text = "Enter your points."
         lblWinner.Text = "Click button (1-6) or (1-9)."
         CheckHand()
@@ -471,6 +475,7 @@ Partial Public Class Yatky_12DiceForm
         imgDice4.Enabled = False
         imgDice5.Enabled = False
         imgDice6.Enabled = False
+        btnKeep.Enabled = False
         lblPlayersTurn.Text = "Enter your points."
         lblWinner.Text = "Click button (1-6) or (1-9)."
         CheckHand()
@@ -486,6 +491,7 @@ Partial Public Class Yatky_12DiceForm
         imgDice4.Enabled = False
         imgDice5.Enabled = False
         imgDice6.Enabled = False
+        btnKeep.Enabled = False
         lblPlayersTurn.Text = "Enter your points."
         lblWinner.Text = "Click button (1-6) or (1-9)."
         CheckHand()

@@ -624,8 +624,8 @@ Partial Public Class Yatky_6DiceForm
     End Sub
 
     ''' <summary>
-    ''' Plays the drop sound, disables the dice pictures so only one die is discarded, and goes on
-    ''' to scoring as the all-equal branch of AnalyzeCheckBoxes does.
+    ''' Plays the drop sound, disables the dice pictures and KEEP ALL so only one die is
+    ''' discarded, and goes on to scoring as the all-equal branch of AnalyzeCheckBoxes does.
     ''' </summary>
     Sub Discard()
         Drop()
@@ -635,6 +635,7 @@ Partial Public Class Yatky_6DiceForm
         imgDice4.Enabled = False
         imgDice5.Enabled = False
         imgDice6.Enabled = False
+        btnKeep.Enabled = False
         lblPlayersTurn.Text = "Enter your points."
         lblWinner.Text = "Click button (1-6) or (1-9)."
         CheckHand()

@@ -95,12 +95,13 @@ Public Class Yatky12Tests
     <Fact>
     Public Sub ClickedWhiteDieDiscardsItsPairAndScoringStarts()
         ' Pairs 1 to 4 match; pair 5 (5 and 6) is discarded, so Chance adds the other ten dice.
+        Raise(f, "btnRoll_Click")
         SetDice("123456123465")
         Raise(f, "btnKeep_Click")
         Assert.True(f.imgDice5.Enabled And Not f.Button8.Enabled)
         Raise(f, "imgDice5_Click")
         Assert.Equal("123406123405", Dice())
-        Assert.False(f.imgDice1.Enabled Or f.imgDice5.Enabled Or f.imgDice6.Enabled)
+        Assert.False(f.imgDice1.Enabled Or f.imgDice5.Enabled Or f.imgDice6.Enabled Or f.btnKeep.Enabled)
         Assert.True(f.Button8.Enabled And f.btn1.Enabled)
         Assert.Equal("Enter your points.", f.lblPlayersTurn.Text)
         Raise(f, "Button8_Click")

@@ -66,7 +66,7 @@ Public Class Yatky6Tests
         Raise(f, "btnKeep_Click")
         Assert.Equal("Discard one die.", f.lblPlayersTurn.Text)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.imgDice6, {EventArgs.Empty})
-        Assert.False(f.imgDice1.Enabled Or f.imgDice6.Enabled)
+        Assert.False(f.imgDice1.Enabled Or f.imgDice6.Enabled Or f.btnKeep.Enabled)
         Assert.Equal("Enter your points.", f.lblPlayersTurn.Text)
         Assert.True(f.Button8.Enabled)
         Raise(f, "Button8_Click")
