@@ -89,8 +89,10 @@ Partial Public Class Yatky_12DiceForm
         End If
         ClearScores()
         CurrentTurn = 1
-        ' The new game starts outside the final round with no player marked out.
+        ' The new game starts outside the final round, with no player marked out and no roll
+        ' made.
         LastTurn = 0
+        Roll = 0
         Tie = 0
         Out1 = 0
         Out2 = 0

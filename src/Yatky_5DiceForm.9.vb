@@ -808,8 +808,9 @@ Partial Public Class Yatky_5DiceForm
         ClearScores()
         CurrentTurn = 1
         ' These fields are zeroed so the new game starts outside the final round with no player
-        ' marked out.
+        ' marked out and no roll made.
         LastTurn = 0
+        Roll = 0
         Tie = 0
         Out1 = 0
         Out2 = 0

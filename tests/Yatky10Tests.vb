@@ -67,6 +67,9 @@ Public Class Yatky10Tests
     Public Sub UpperRowScoresEveryMatchedPairOfTheFaceRanksAndPassesTheTurn()
         ' Fours matched at pairs 1 and 4; the other fours have no partner showing 4.
         Raise(f, "btnRoll_Click")
+        Raise(f, "NewGameMenu_Click")
+        Raise(f, "btnRoll_Click")
+        Assert.Equal("First round.", f.lblWinner.Text)
         SetDice("4424143244")
         Raise(f, "btnKeep_Click")
         Assert.True(f.btn4.Enabled And f.Button1.Enabled And Not f.btnRoll.Enabled)

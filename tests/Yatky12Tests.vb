@@ -76,6 +76,8 @@ Public Class Yatky12Tests
     <Fact>
     Public Sub RollChangesOnlyTheDiceNotKeptAndTheFifthRollKeepsAll()
         Raise(f, "btnRoll_Click")
+        Raise(f, "NewGameMenu_Click")
+        Raise(f, "btnRoll_Click")
         SetDice("000000000000")
         f.chkKeep2.Checked = True
         f.chkKeep5.Checked = True

@@ -72,6 +72,9 @@ Public Class Yatky5Tests
     <Fact>
     Public Sub TurnScoresIntoThePlayersCellsRanksAndPassesTheTurn()
         Raise(f, "btnRoll_Click")
+        Raise(f, "NewGameMenu_Click")
+        Raise(f, "btnRoll_Click")
+        Assert.Equal("First round.", f.lblWinner.Text)
         SetDice("33355")
         Raise(f, "btnKeep_Click")
         Raise(f, "btn3_Click")

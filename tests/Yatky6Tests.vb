@@ -47,7 +47,10 @@ Public Class Yatky6Tests
     <Fact>
     Public Sub ATurnScoresIntoThePlayersCellsAndPassesTheTurn()
         Dim f = Start("Ann", "Bob")
+        Raise(f, "btnRoll_Click")
+        Raise(f, "NewGameMenu_Click")
         Roll(f, 4, 4, 4, 4, 4, 4)
+        Assert.Equal("First turn.", f.lblWinner.Text)
         Raise(f, "btnKeep_Click")
         Assert.True(f.btn4.Enabled)
         Raise(f, "btn4_Click")
