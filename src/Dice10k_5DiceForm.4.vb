@@ -502,8 +502,8 @@ Partial Public Class Dice10k_5DiceForm
         If btnRoll.Enabled = True Then
             If lblTotalScore.Text <> "" Then
                 ' Assigning lblScore1.Text raises lblScore1_TextChanged when the text changes, and
-                ' that handler finishes before the next line runs; a turn that banks 0 leaves the
-                ' text as it is, so the handler is run first. So the LastTurn and "Game
+                ' that handler finishes before the next line runs. When a turn that banks 0 leaves
+                ' the text as it is, the handler is called first instead. So the LastTurn and "Game
                 ' ends." checks below already see this new score.
                 S1 = S1 + TS
                 If lblScore1.Text = CStr(S1) Then lblScore1_TextChanged(lblScore1, EventArgs.Empty)

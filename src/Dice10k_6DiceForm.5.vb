@@ -231,8 +231,8 @@ Partial Public Class Dice10k_6DiceForm
         If Not Me.lblTotalScore.Text = "" Then
             Me.S1 = Me.S1 + Me.TS
             ' Setting Text raises lblScore1.TextChanged during this assignment, so the LastTurn
-            ' and "Game ends." checks below already see what that handler did. If TS is 0 the text
-            ' stays the same, so the handler is run first.
+            ' and "Game ends." checks below already see what that handler did. When a TS of 0 leaves
+            ' the text as it is, the handler is called first instead.
             If Me.lblScore1.Text = CStr(Me.S1) Then
                 Me.lblScore1_TextChanged(Me.lblScore1, EventArgs.Empty)
             End If
