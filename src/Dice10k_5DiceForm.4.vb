@@ -795,7 +795,7 @@ Partial Public Class Dice10k_5DiceForm
                     If S4 > S1 And S4 > S2 And S4 > S3 Then Winner() : Exit Sub
                 End If
                 If R4 > 1 Then
-                    If S1 <> S2 Or S1 <> S3 Or S2 <> S3 Then Winner() : Exit Sub
+                    If S1 <> S2 And S1 <> S3 And S2 <> S3 Then Winner() : Exit Sub
                     If S1 = S2 And S4 < S1 Then Out4 = 1 : TiedGame() : Exit Sub
                     If S1 = S3 And S4 < S1 Then Out4 = 1 : TiedGame() : Exit Sub
                     If S2 = S3 And S4 < S2 Then Out4 = 1 : TiedGame() : Exit Sub
