@@ -39,7 +39,7 @@ Partial Public Class Dice10k_5DiceForm
                         End If
                     End If
                     If R5 > 1 Then
-                        If S1 = S2 Or S1 = S3 Or S1 = S4 Or S2 = S3 Or S2 = S4 Then
+                        If S1 = S2 Or S1 = S3 Or S1 = S4 Or S2 = S3 Or S2 = S4 Or S3 = S4 Then
                             TiedGame()
                             Exit Sub
                         ElseIf S1 <> S2 Or S1 <> S3 Or S1 <> S4 Or S2 <> S3 Or S2 <> S4 Then
@@ -98,7 +98,7 @@ Partial Public Class Dice10k_5DiceForm
             If LastTurn = 1 Then
                 If PlayerNumber = 6 Then
                     If S1 <> S2 And S1 <> S3 And S1 <> S4 And S1 <> S5 And S1 <> S6 And S2 <> S3 And S2 <> S4 And S2 <> S5 Then
-                        If S2 <> S6 And S3 <> S4 And S3 <> S5 And S3 <> S6 And S4 <> S5 And S4 <> S6 Then
+                        If S2 <> S6 And S3 <> S4 And S3 <> S5 And S3 <> S6 And S4 <> S5 And S4 <> S6 And S5 <> S6 Then
                             Winner()
                             Exit Sub
                         End If
