@@ -68,22 +68,22 @@ Partial Public Class Dice10k_6DiceForm
         MsgBox("CONGRATULATION TO THE WINNER!", , "Greeting")
     End Sub
     Public Sub imgDice1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice1.Click
-        chkKeep1.Checked = 1 - chkKeep1.Checked
+        chkKeep1.Checked = Not chkKeep1.Checked
     End Sub
     Public Sub imgDice2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice2.Click
-        chkKeep2.Checked = 1 - chkKeep2.Checked
+        chkKeep2.Checked = Not chkKeep2.Checked
     End Sub
     Public Sub imgDice3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice3.Click
-        chkKeep3.Checked = 1 - chkKeep3.Checked
+        chkKeep3.Checked = Not chkKeep3.Checked
     End Sub
     Public Sub imgDice4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice4.Click
-        chkKeep4.Checked = 1 - chkKeep4.Checked
+        chkKeep4.Checked = Not chkKeep4.Checked
     End Sub
     Public Sub imgDice5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice5.Click
-        chkKeep5.Checked = 1 - chkKeep5.Checked
+        chkKeep5.Checked = Not chkKeep5.Checked
     End Sub
     Public Sub imgDice6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice6.Click
-        chkKeep6.Checked = 1 - chkKeep6.Checked
+        chkKeep6.Checked = Not chkKeep6.Checked
     End Sub
     ''' <summary>
     ''' Wraps from the last seat back to seat 1, since PlayerNumber is the seat count. A CurrentTurn
@@ -613,7 +613,7 @@ Partial Public Class Dice10k_6DiceForm
                 End If
             End If
             If Me.R4 > 1 Then
-                If Not Me.S1 = Me.S2 Or Not Me.S1 = Me.S3 Or Not Me.S2 = Me.S3 Then
+                If Not Me.S1 = Me.S2 And Not Me.S1 = Me.S3 And Not Me.S2 = Me.S3 Then
                     Me.Winner()
                     Return
                 End If
@@ -707,7 +707,7 @@ Partial Public Class Dice10k_6DiceForm
                 End If
             End If
             If Me.R5 > 1 Then
-                If Me.S1 = Me.S2 Or Me.S1 = Me.S3 Or Me.S1 = Me.S4 Or Me.S2 = Me.S3 Or Me.S2 = Me.S4 Then
+                If Me.S1 = Me.S2 Or Me.S1 = Me.S3 Or Me.S1 = Me.S4 Or Me.S2 = Me.S3 Or Me.S2 = Me.S4 Or Me.S3 = Me.S4 Then
                     Me.TiedGame()
                     Return
                 End If
@@ -785,7 +785,7 @@ Partial Public Class Dice10k_6DiceForm
         ' Winner is called only when none of the compared score pairs are equal. The pairwise
         ' tests are split over two nested conditions.
         If Not Me.S1 = Me.S2 And Not Me.S1 = Me.S3 And Not Me.S1 = Me.S4 And Not Me.S1 = Me.S5 And Not Me.S1 = Me.S6 And Not Me.S2 = Me.S3 And Not Me.S2 = Me.S4 And Not Me.S2 = Me.S5 Then
-            If Not Me.S2 = Me.S6 And Not Me.S3 = Me.S4 And Not Me.S3 = Me.S5 And Not Me.S3 = Me.S6 And Not Me.S4 = Me.S5 And Not Me.S4 = Me.S6 Then
+            If Not Me.S2 = Me.S6 And Not Me.S3 = Me.S4 And Not Me.S3 = Me.S5 And Not Me.S3 = Me.S6 And Not Me.S4 = Me.S5 And Not Me.S4 = Me.S6 And Not Me.S5 = Me.S6 Then
                 Me.Winner()
                 Return
             End If
