@@ -350,7 +350,7 @@ Partial Public Class Yatky_10DiceForm
         R6 = 1
         lblRank6.Text = R6
 
-        Y1 = Y2 = Y3 = Y4 = Y5 = Y6 = 0
+        Y1 = 0 : Y2 = 0 : Y3 = 0 : Y4 = 0 : Y5 = 0 : Y6 = 0
 
     End Sub
 
