@@ -123,7 +123,11 @@ Partial Public Class Yatky_12DiceForm
     Public Function RollDice() As Integer
 
         'Generate a random integer between 1 and 6.
-        Randomize()
+        Static seeded As Boolean
+        If Not seeded Then
+            Randomize()
+            seeded = True
+        End If
         ' Rnd returns a value from 0 up to but not including 1, so 6 * Rnd() + 1 lies in [1, 7)
         ' and Int gives 1 to 6. For example, 0.999 gives 6.994, which becomes 6.
         Return Int((6 * Rnd()) + 1)
@@ -136,7 +140,11 @@ Partial Public Class Yatky_12DiceForm
     Public Function RollDiceRed() As Integer
 
         'Generate a random integer between 1 and 6.
-        Randomize()
+        Static seeded As Boolean
+        If Not seeded Then
+            Randomize()
+            seeded = True
+        End If
         ' Same range and method as RollDice: 1 to 6.
         Return Int((6 * Rnd()) + 1)
 
