@@ -118,8 +118,12 @@ Partial Public Class Yatky_5DiceForm
 
 
     Public Function RollDice() As Integer
-        ' Randomize reseeds from the system timer on every roll.
-        Randomize()
+        ' Randomize seeds from the system timer on the first roll only.
+        Static seeded As Boolean
+        If Not seeded Then
+            Randomize()
+            seeded = True
+        End If
         ' Rnd returns a value in [0,1), so the result is 1 to 6. Example: Rnd 0.99 gives Int(6.94)
         ' = 6.
         RollDice = Int((6 * Rnd()) + 1)
