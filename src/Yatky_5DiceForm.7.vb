@@ -36,7 +36,7 @@ Partial Public Class Yatky_5DiceForm
             ' Dropping one copy of the repeated value leaves four different values. The runs 1-4,
             ' 2-5 and 3-6 sum to 10, 14 and 18.
             b = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 - X
-            If b = 10 Or b = 14 Then
+            If b = 10 Or (b = 14 And InStr(DiceRolled, "1") = 0) Then
                 DiceScore = 30
                 LSS = 30
             ElseIf b = 18 Then
@@ -95,8 +95,7 @@ Partial Public Class Yatky_5DiceForm
         ' from all four others.
         Loop1 = 1
         Do
-            ' CountFinal restarts on each pass, so after the loop it holds the last pass's count,
-            ' which is 0 when no pass reached 4.
+            ' CountFinal restarts on each pass, so after the loop it holds the last pass's count.
             CountFinal = 0
             CountFinal2 = Mid(DiceRolled, Loop1, 1)
             Loop2 = Loop1 + 1
@@ -111,16 +110,16 @@ Partial Public Class Yatky_5DiceForm
                 Loop2 = Loop2 + 1
             Loop
 
-            'Only 4 checks should be done, since if there is a pair, we can't make a standard straight.
-            If CountFinal = 4 Then
+            'Stop at the first pass that finds a pair, since if there is a pair, we can't make a standard straight.
+            If CountFinal < 5 - Loop1 Then
                 Exit Do
             End If
 
             Loop1 = Loop1 + 1
         Loop Until Loop1 > 5
 
-        ' B stays 0 unless CountFinal is 4, and in that case only a Joker scores 40.
-        If CountFinal = 4 Then
+        ' B stays 0 unless every pass found no pair, and in that case only a Joker scores 40.
+        If Loop1 > 5 Then
             B = Dice1 + Dice2 + Dice3 + Dice4 + Dice5
         End If
 
