@@ -94,7 +94,7 @@ Partial Public Class Yatky_5DiceForm
             C1 = C1 + d2
             C3 = C3 - d23
 
-            lblW1.Text = d2
+            If lblRank1.Text <> "1" Then lblW1.Text = d2
             lblW3.Text = -(d23)
             C4 = C4 - d24 ' slevu dostava 2. v poradi
             C5 = C5 - d25
@@ -261,7 +261,7 @@ Partial Public Class Yatky_5DiceForm
             C1 = C1 + d2
             C3 = C3 - d23
 
-            lblW1.Text = d2
+            If lblRank1.Text <> "1" Then lblW1.Text = d2
             lblW3.Text = -(d23)
 
             C4 = C4 - d24 ' slevu dostava 2. v poradi
