@@ -126,10 +126,14 @@ Partial Public Class Yatky_6DiceForm
 
     ''' <summary>
     ''' Rnd returns a value in [0, 1), so the result is always 1 to 6. Example: Rnd = 0.99 gives
-    ''' 5.94 + 1 = 6.94, and Int makes it 6. Randomize reseeds from the system timer on every call.
+    ''' 5.94 + 1 = 6.94, and Int makes it 6. Randomize seeds from the system timer once, on the first call.
     ''' </summary>
     Public Function RollDice() As Integer
-        Randomize()
+        Static seeded As Boolean
+        If Not seeded Then
+            Randomize()
+            seeded = True
+        End If
         Return Int((6 * Rnd()) + 1)
     End Function
 
