@@ -707,7 +707,7 @@ Partial Public Class Yatky_10DiceForm
             lblW2.ForeColor = Color.Green
             C1 += aa
             C3 -= ac
-            lblW1.Text = aa
+            If lblRank1.Text <> "1" Then lblW1.Text = aa
             lblW3.Text = -ac
         End If
 

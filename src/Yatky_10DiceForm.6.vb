@@ -47,7 +47,8 @@ Partial Public Class Yatky_10DiceForm
             ' into a gain here, and adding it on the next line gives player 1 a loss.
             C2 = C2 - DifScore1 + DifScore4 + DifScore5 : lblW2.Text = -DifScore1 + DifScore4 + DifScore5
             lblW2.ForeColor = Color.Green
-            C1 = C1 + DifScore1 : C3 = C3 - DifScore4 : lblW1.Text = DifScore1 : lblW3.Text = -DifScore4
+            C1 = C1 + DifScore1 : C3 = C3 - DifScore4 : lblW3.Text = -DifScore4
+            If lblRank1.Text <> "1" Then lblW1.Text = DifScore1
             C4 = C4 - DifScore5 : lblW4.Text = -DifScore5
         End If
 
@@ -122,7 +123,8 @@ Partial Public Class Yatky_10DiceForm
             lblW2.Text = -DifScore1 + DifScore6 + DifScore7 + DifScore8
             lblW2.ForeColor = Color.Green
             C1 = C1 + DifScore1 : C3 = C3 - DifScore6
-            lblW1.Text = DifScore1 : lblW3.Text = -DifScore6
+            lblW3.Text = -DifScore6
+            If lblRank1.Text <> "1" Then lblW1.Text = DifScore1
             C4 = C4 - DifScore7 : C5 = C5 - DifScore8
             lblW4.Text = -DifScore7 : lblW5.Text = -DifScore8
         End If
@@ -226,7 +228,8 @@ Partial Public Class Yatky_10DiceForm
             lblW2.Text = -DifScore1 + DifScore12 + DifScore13 + DifScore14 + DifScore15
             lblW2.ForeColor = Color.Green
             C1 = C1 + DifScore1 : C3 = C3 - DifScore12
-            lblW1.Text = DifScore1 : lblW3.Text = -DifScore12
+            lblW3.Text = -DifScore12
+            If lblRank1.Text <> "1" Then lblW1.Text = DifScore1
             C4 = C4 - DifScore13 : C5 = C5 - DifScore14
             lblW4.Text = -DifScore13 : lblW5.Text = -DifScore14
             C6 = C6 - DifScore15 : lblW6.Text = -DifScore15

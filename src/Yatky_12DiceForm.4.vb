@@ -95,7 +95,7 @@ Partial Public Class Yatky_12DiceForm
             ' so the balances keep the same total.
             C1 += temp12
             C3 -= temp23
-            lblW1.Text = CStr(temp12)
+            If lblRank1.Text <> "1" Then lblW1.Text = CStr(temp12)
             lblW3.Text = CStr(-temp23)
         End If
         If lblRank3.Text = "1" Then
@@ -163,7 +163,7 @@ Partial Public Class Yatky_12DiceForm
             lblW2.ForeColor = Color.Green
             C1 += temp12
             C3 -= temp23
-            lblW1.Text = CStr(temp12)
+            If lblRank1.Text <> "1" Then lblW1.Text = CStr(temp12)
             lblW3.Text = CStr(-temp23)
             C4 -= temp24
             lblW4.Text = CStr(-temp24)
@@ -264,7 +264,7 @@ Partial Public Class Yatky_12DiceForm
             lblW2.ForeColor = Color.Green
             C1 += temp12
             C3 -= temp23
-            lblW1.Text = CStr(temp12)
+            If lblRank1.Text <> "1" Then lblW1.Text = CStr(temp12)
             lblW3.Text = CStr(-temp23)
             C4 -= temp24
             C5 -= temp25
@@ -406,7 +406,7 @@ Partial Public Class Yatky_12DiceForm
             lblW2.ForeColor = Color.Green
             C1 += temp_1_2
             C3 -= temp_2_3
-            lblW1.Text = CStr(temp_1_2)
+            If lblRank1.Text <> "1" Then lblW1.Text = CStr(temp_1_2)
             lblW3.Text = CStr(-temp_2_3)
             C4 -= temp_2_4
             C5 -= temp_2_5

@@ -556,7 +556,7 @@ Partial Public Class Yatky_5DiceForm
             lblW2.ForeColor = Color.Green
             C1 = C1 + Win1
             C3 = C3 - Win3
-            lblW1.Text = Win1
+            If lblRank1.Text <> "1" Then lblW1.Text = Win1
             lblW3.Text = Win3 * -1
         End If
 
@@ -625,7 +625,7 @@ Partial Public Class Yatky_5DiceForm
             lblW2.ForeColor = Color.Green
             C1 = C1 + Win1
             C3 = C3 - Win4
-            lblW1.Text = Win1
+            If lblRank1.Text <> "1" Then lblW1.Text = Win1
             lblW3.Text = Win4 * -1
             C4 = C4 - Win5
             lblW4.Text = Win5 * -1

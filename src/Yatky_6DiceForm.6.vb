@@ -813,7 +813,7 @@ Partial Public Class Yatky_6DiceForm
             lblW2.ForeColor = Color.Green
             C1 = C1 + W1
             C3 = C3 - W3
-            lblW1.Text = W1
+            If lblRank1.Text <> "1" Then lblW1.Text = W1
             lblW3.Text = -W3
         End If
 

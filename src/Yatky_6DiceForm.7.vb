@@ -60,7 +60,7 @@ Partial Public Class Yatky_6DiceForm
             lblW2.ForeColor = Color.Green
             C1 = C1 + soucet12
             C3 = C3 - soucet23
-            lblW1.Text = soucet12
+            If lblRank1.Text <> "1" Then lblW1.Text = soucet12
             lblW3.Text = -soucet23
             C4 = C4 - soucet24
             lblW4.Text = -soucet24
@@ -160,7 +160,7 @@ Partial Public Class Yatky_6DiceForm
             lblW2.ForeColor = Color.Green
             C1 = C1 + soucet12
             C3 = C3 - soucet23
-            lblW1.Text = soucet12
+            If lblRank1.Text <> "1" Then lblW1.Text = soucet12
             lblW3.Text = -soucet23
             C4 = C4 - soucet24
             C5 = C5 - soucet25
@@ -289,7 +289,7 @@ Partial Public Class Yatky_6DiceForm
             lblW2.ForeColor = Color.Green
             C1 = C1 + soucet12
             C3 = C3 - soucet23
-            lblW1.Text = soucet12
+            If lblRank1.Text <> "1" Then lblW1.Text = soucet12
             lblW3.Text = -soucet23
             C4 = C4 - soucet24
             C5 = C5 - soucet25
