@@ -95,8 +95,12 @@ Partial Public Class Dice10k_5DiceForm
 
     Public Function RollDice() As Integer
 
-        ' Randomize with no argument reseeds from the system timer, and it runs on every roll.
-        Randomize()
+        ' Randomize seeds from the system timer on the first roll only.
+        Static seeded As Boolean
+        If Not seeded Then
+            Randomize()
+            seeded = True
+        End If
         ' Rnd is at least 0 and below 1, so 6 * Rnd() + 1 is at least 1 and below 7, and Int gives
         ' 1 to 6. For example, Rnd = 0.999 gives 6.994, which becomes 6.
         RollDice = Int((6 * Rnd()) + 1)

@@ -137,7 +137,11 @@ Partial Public Class Dice10k_6DiceForm
         End Select
     End Function
     Function RollDice() As Integer
-        Randomize()
+        Static seeded As Boolean
+        If Not seeded Then
+            Randomize()
+            seeded = True
+        End If
         ' Rnd() is below 1, so 6 * Rnd() + 1 falls in [1, 7) and Int gives a face from 1 to 6.
         RollDice = Int((6 * Rnd()) + 1)
         Return RollDice

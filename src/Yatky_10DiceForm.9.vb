@@ -114,14 +114,22 @@ Partial Public Class Yatky_10DiceForm
     End Sub
 
     Public Function RollDice() As Integer
-        ' Randomize with no argument reseeds from the system timer on every call.
-        Randomize()
+        ' Randomize seeds from the system timer on the first call only.
+        Static seeded As Boolean
+        If Not seeded Then
+            Randomize()
+            seeded = True
+        End If
         ' Rnd is at least 0 and below 1, so Int gives 1 to 6. For example, 0.99 × 6 + 1 = 6.94,
         ' which becomes 6.
         Return Int((6 * Rnd()) + 1) 'THIS WILL RETURN A VALUE BETWEEN 1 AND 6
     End Function
     Public Function RollDiceRed() As Integer
-        Randomize()
+        Static seeded As Boolean
+        If Not seeded Then
+            Randomize()
+            seeded = True
+        End If
         ' Same formula and range of 1 to 6 as RollDice.
         Return Int((6 * Rnd()) + 1)
     End Function
