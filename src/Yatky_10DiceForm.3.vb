@@ -405,19 +405,19 @@ Partial Class Yatky_10DiceForm
 
     ' A click on black die k works its keep box.
     Public Sub imgDice1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice1.Click
-        chkKeep1.Checked = 1 - chkKeep1.Checked
+        chkKeep1.Checked = Not chkKeep1.Checked
     End Sub
     Public Sub imgDice2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice2.Click
-        chkKeep2.Checked = 1 - chkKeep2.Checked
+        chkKeep2.Checked = Not chkKeep2.Checked
     End Sub
     Public Sub imgDice3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice3.Click
-        chkKeep3.Checked = 1 - chkKeep3.Checked
+        chkKeep3.Checked = Not chkKeep3.Checked
     End Sub
     Public Sub imgDice4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice4.Click
-        chkKeep4.Checked = 1 - chkKeep4.Checked
+        chkKeep4.Checked = Not chkKeep4.Checked
     End Sub
     Public Sub imgDice5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgDice5.Click
-        chkKeep5.Checked = 1 - chkKeep5.Checked
+        chkKeep5.Checked = Not chkKeep5.Checked
     End Sub
 
 End Class
