@@ -197,6 +197,34 @@ Public Class Dice10kTests
         Assert.Equal({ann, bob}, Txt("lblCash1", "lblCash2"))
     End Sub
 
+    ''' <summary>
+    ''' Four players: Ann and Bob pass 10000 with the same total, Cy banks 300 and Dee 100, so Dee's
+    ''' last turn leaves the lead tied and Ann and Bob play it off.
+    ''' </summary>
+    <Theory>
+    <InlineData("Dice10k_5DiceForm")>
+    <InlineData("Dice10k_6DiceForm")>
+    Public Sub LeadersLevelAtTheEndOfTheFinalRoundPlayATieBreak(ByVal name As String)
+        Start(name)
+        Raise(f, "FourMenu_Click")
+        Raise(f, "NewGameMenu_Click")
+        For Each player In {"Ann", "Bob"}
+            Do
+                Roll("11111")
+                Raise(f, "btnKeep_Click")
+            Loop Until CInt(Txt("lblTotalScore")(0)) >= 10000
+            Raise(f, "btnPass_Click")
+        Next
+        Roll("33326")
+        Raise(f, "btnKeep_Click")
+        Raise(f, "btnPass_Click")
+        Roll("12346")
+        KeepBox(1)
+        ClosingModal(Sub() Raise(f, "btnPass_Click"))
+        Assert.Equal({"300", "100"}, Txt("lblScore3", "lblScore4"))
+        Assert.Equal({"Tied game.", "Ann - ROLL DICE."}, Txt("lblWinner", "lblPlayersTurn"))
+    End Sub
+
     <Theory>
     <InlineData("Dice10k_5DiceForm")>
     <InlineData("Dice10k_6DiceForm")>

@@ -85,6 +85,14 @@ Public Class Yatky5Tests
     End Sub
 
     <Fact>
+    Public Sub StraightsScoreOnlyARunOfDice()
+        ' 1, 3, 4 and 6 add up to 14 as 2 to 5 do; 1, 2, 2, 5 and 5 add up to 15 as 1 to 5 do.
+        Turn("13466", "Button6_Click") : Turn("23455", "Button6_Click")
+        Turn("12255", "Button7_Click") : Turn("15432", "Button7_Click")
+        Assert.Equal({"0", "30", "0", "40"}, {f.lbl1_sstraight.Text, f.lbl2_sstraight.Text, f.lbl1_straight.Text, f.lbl2_straight.Text})
+    End Sub
+
+    <Fact>
     Public Sub GameEndAddsTheBonusRanksNamesTheWinnerPaysAndEntersTheHighScores()
         ' Ann: five of a kind in each number (105, so the 35 bonus), then 6,6,6,5,5 below (137).
         ' Bob: 1,1,2,2,3 throughout (9 above, 27 below).
