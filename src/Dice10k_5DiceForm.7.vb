@@ -103,9 +103,7 @@ Partial Public Class Dice10k_5DiceForm
         End If
         ' Rnd is at least 0 and below 1, so 6 * Rnd() + 1 is at least 1 and below 7, and Int gives
         ' 1 to 6. For example, Rnd = 0.999 gives 6.994, which becomes 6.
-        RollDice = Int((6 * Rnd()) + 1)
-
-        Return RollDice
+        Return Int((6 * Rnd()) + 1)
 
     End Function 'rolling dice
 

@@ -143,8 +143,7 @@ Partial Public Class Dice10k_6DiceForm
             seeded = True
         End If
         ' Rnd() is below 1, so 6 * Rnd() + 1 falls in [1, 7) and Int gives a face from 1 to 6.
-        RollDice = Int((6 * Rnd()) + 1)
-        Return RollDice
+        Return Int((6 * Rnd()) + 1)
     End Function
 
     ''' <summary>
