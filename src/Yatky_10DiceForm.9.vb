@@ -1,7 +1,7 @@
 Partial Public Class Yatky_10DiceForm
     Inherits System.Windows.Forms.Form
 
-#Region "Class 14 PUT IN CLASS 14"
+#Region "Method ReturnDiceNumber"
     ''' <summary>
     ''' Maps columns 1 to 5 to Dice1 through Dice5. A column outside 1 to 5, or a die value outside
     ''' 0 to 6, returns 0.
@@ -103,7 +103,7 @@ Partial Public Class Yatky_10DiceForm
 
 #End Region
 
-#Region "Class 14 PUT IN CLASS 13"
+#Region "Dice, saving, scoring, names and winner"
 
     Public Sub Reville()
         ' Sound plays only when Sound is 1. WaitToComplete blocks the calling thread until
