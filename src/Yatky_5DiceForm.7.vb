@@ -34,7 +34,8 @@ Partial Public Class Yatky_5DiceForm
 
         If CountFinal = 1 Then
             ' Dropping one copy of the repeated value leaves four different values. The runs 1-4,
-            ' 2-5 and 3-6 sum to 10, 14 and 18.
+            ' 2-5 and 3-6 sum to 10, 14 and 18. 1,3,4,6 and 1,2,5,6 sum to 14 as well, so 14 counts
+            ' only without a 1.
             b = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 - X
             If b = 10 Or (b = 14 And InStr(DiceRolled, "1") = 0) Then
                 DiceScore = 30

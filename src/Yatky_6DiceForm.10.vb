@@ -126,7 +126,8 @@ Partial Public Class Yatky_6DiceForm
 
     ''' <summary>
     ''' Rnd returns a value in [0, 1), so the result is always 1 to 6. Example: Rnd = 0.99 gives
-    ''' 5.94 + 1 = 6.94, and Int makes it 6. Randomize seeds from the system timer once, on the first call.
+    ''' 5.94 + 1 = 6.94, and Int makes it 6. Randomize seeds from the system timer on the first
+    ''' call only.
     ''' </summary>
     Public Function RollDice() As Integer
         Static seeded As Boolean
