@@ -160,10 +160,11 @@ Partial Public Class Yatky_6DiceForm
         Loop
 
         If Count = 1 Then
-            ' Subtracting the duplicated face leaves the sum of five different faces. Example:
-            ' 2,3,4,5,6,6 gives 26 - 6 = 20.
+            ' Subtracting the duplicated face leaves the sum of the different faces, the discarded
+            ' die counting 0. The runs 1-4, 2-5 and 3-6 sum to 10, 14 and 18. 1,3,4,6 and 1,2,5,6
+            ' sum to 14 as well, so 14 counts only without a 1.
             SumDice = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6 - SumDice
-            If SumDice = 10 Or SumDice = 14 Then
+            If SumDice = 10 Or (SumDice = 14 And InStr(DiceRolled, "1") = 0) Then
                 DiceScore = 30
                 LSS = 30
             ElseIf SumDice = 18 Then
@@ -217,8 +218,8 @@ Partial Public Class Yatky_6DiceForm
     End Sub
 
     ''' <summary>
-    ''' Large straight scores 40 when a position differs from four later dice and the sum is 15 or
-    ''' 20. A Joker forces 40.
+    ''' Large straight scores 40 when all six dice differ, the discarded one being 0, and the sum is
+    ''' 15 or 20. A Joker forces 40.
     ''' </summary>
     Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 '******************************************************************************************************************
@@ -246,21 +247,21 @@ Partial Public Class Yatky_6DiceForm
                 End If
                 Y = Y + 1
             Loop
-            ' Count is reset for each position and counts later dice that differ from die X.
-            ' Example: for 1,2,3,4,5,5, X=1 gives 5 and X=2 gives 4, so the loop exits there.
-            If Count = 4 Then
+            ' Count is reset for each position and counts later dice that differ from die X. The
+            ' loop stops at the first die that a later die equals, since a pair makes no straight.
+            If Count < 6 - X Then
                 Exit Do
             End If
             X = X + 1
         Loop
 
-        ' If the loop ran out, Count comes from X=6, which has no later dice and is 0. SumDice
-        ' then stays 0 and cannot match below.
-        If Count = 4 Then
+        ' Only when all six dice differ (the discarded die counts as 0) does the loop run out;
+        ' otherwise SumDice stays 0 and cannot match below.
+        If X = 7 Then
             SumDice = Dice1 + Dice2 + Dice3 + Dice4 + Dice5 + Dice6
         End If
 
-        ' Continuing the example, 1+2+3+4+5+5 = 20 scores 40.
+        ' With the discarded 0, 1 to 5 sum to 15 and 2 to 6 to 20.
         If SumDice = 15 Or SumDice = 20 Then
             DiceScore = 40
             LS = 40
