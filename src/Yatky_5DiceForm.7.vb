@@ -91,9 +91,8 @@ Partial Public Class Yatky_5DiceForm
         DiceRolled = Dice1 & Dice2 & Dice3 & Dice4 & Dice5
         Dim B, X2, CountFinal, CountFinal2, Loop1, Loop2 As Integer
 
-        ' Each pass compares one die with the dice after it and counts how many differ. Only the
-        ' first pass makes four comparisons, so CountFinal can reach 4 only when die 1 differs
-        ' from all four others.
+        ' Each pass compares one die with the dice after it and counts how many differ. Pass Loop1
+        ' has 5 - Loop1 later dice, so a smaller count means a later die equals this one.
         Loop1 = 1
         Do
             ' CountFinal restarts on each pass, so after the loop it holds the last pass's count.
@@ -119,7 +118,7 @@ Partial Public Class Yatky_5DiceForm
             Loop1 = Loop1 + 1
         Loop Until Loop1 > 5
 
-        ' B stays 0 unless every pass found no pair, and in that case only a Joker scores 40.
+        ' B stays 0 when a pass found a pair, and then only a Joker scores 40.
         If Loop1 > 5 Then
             B = Dice1 + Dice2 + Dice3 + Dice4 + Dice5
         End If

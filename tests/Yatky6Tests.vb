@@ -79,15 +79,15 @@ Public Class Yatky6Tests
     <Fact>
     Public Sub StraightsAfterTheDiscardScoreOnlyARunOfDice()
         Dim f = Start("Ann", "Bob")
-        Dim Turn = Sub(dice As Integer(), category As String)
+        Dim turn = Sub(dice As Integer(), category As String)
                        Roll(f, dice)
                        Raise(f, "btnKeep_Click")
                        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.imgDice6, {EventArgs.Empty})
                        Raise(f, category)
                    End Sub
         ' The sixth die is discarded. 1, 3, 4 and 6 add up to 14 as 2 to 5 do; 1, 1, 3, 5 and 5 add up to 15 as 1 to 5 do.
-        Turn({1, 3, 4, 6, 6, 2}, "Button6_Click") : Turn({1, 1, 3, 5, 5, 2}, "Button7_Click")
-        Turn({2, 3, 4, 5, 6, 6}, "Button7_Click") : Turn({2, 3, 4, 5, 5, 1}, "Button6_Click")
+        turn({1, 3, 4, 6, 6, 2}, "Button6_Click") : turn({1, 1, 3, 5, 5, 2}, "Button7_Click")
+        turn({2, 3, 4, 5, 6, 6}, "Button7_Click") : turn({2, 3, 4, 5, 5, 1}, "Button6_Click")
         Assert.Equal({"0", "0", "40", "30"}, {f.lbl1_sstraight.Text, f.lbl2_straight.Text, f.lbl1_straight.Text, f.lbl2_sstraight.Text})
     End Sub
 
